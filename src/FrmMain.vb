@@ -1,0 +1,417 @@
+Imports System.Net
+
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' PNodeIndex and ChildIndex decide whether TreeLanguage adds the second calibration node.
+    ''' </summary>
+    Dim PNodeIndex As Integer
+    Dim ChildIndex As Integer
+
+    Dim NetErr As Boolean
+
+
+    Public fr As Form
+
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripTextBox4 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ALC708MenuItem1 As System.Windows.Forms.ToolStripMenuItem
+
+    Public Sub TreeLanguage()
+
+        ' Only language 0 (Chinese) and 1 (English) build the tree; the tag code below assumes one
+        ' of them ran.
+        If InitValue(1) = 0 Then
+
+            TreeView1.Nodes.Clear()
+            Me.TreeView1.BeginUpdate()
+
+            TreeView1.Nodes.Add("模块配置")
+            With TreeView1.Nodes(0).Nodes
+                .Add("定时器设置")
+                .Add("发动机设置")
+                .Add("发电机设置")
+                .Add("负载设置")
+                .Add("模拟传感器设置")
+                .Add("开关量输入口设置")
+                .Add("继电器输出口设置")
+                If InitValue(0) = "ALC708" Then
+                    .Add("定时及短信开机设置")
+                    .Add("日出日落设置")
+                Else
+                    .Add("定时开机设置")
+                End If
+                .Add("模块设置")
+            End With
+
+            ' Indexes 1, 2 and 4 are the Engine, Generator and Sensor children in the order added
+            ' above.
+            With TreeView1.Nodes(0).Nodes(1).Nodes
+                .Add("发动机选项")
+                .Add("电池设置")
+                .Add("转速设置")
+            End With
+
+            With TreeView1.Nodes(0).Nodes(2).Nodes
+                .Add("发电机选项")
+                .Add("发电机电压")
+                .Add("发电机频率")
+
+            End With
+
+            With TreeView1.Nodes(0).Nodes(4).Nodes
+                .Add("发动机温度")
+                .Add("机油压力")
+                .Add("燃油位")
+                .Add("可编程传感器")
+            End With
+            TreeView1.Nodes.Add("模块监控")
+            With TreeView1.Nodes(1).Nodes
+                .Add("状态监控")
+                .Add("电力监控")
+                .Add("I/O口监控")
+                .Add("历史记录")
+            End With
+
+            TreeView1.Nodes.Add("模块校准")
+            TreeView1.Nodes(2).Nodes.Add("日期/时间及累计数据")
+            ' The extra calibration node appears only when PNodeIndex is 2 and ChildIndex is 1,
+            ' and only while the tree is being rebuilt.
+            If PNodeIndex = 2 And ChildIndex = 1 Then
+                TreeView1.Nodes(2).Nodes.Add("数据校准")
+            End If
+        ElseIf InitValue(1) = 1 Then
+
+            TreeView1.Nodes.Clear()
+            TreeView1.Nodes.Add("Edit Config")
+
+            With TreeView1.Nodes(0).Nodes
+                .Add("Timers")
+                .Add("Engine")
+                .Add("Generator")
+                .Add("Load")
+                .Add("Sensor")
+                .Add("Digital Inputs")
+                .Add("Relay Outputs")
+                If InitValue(0) = "ALC708" Then
+                    .Add("Timer Or SMS Start")
+                    .Add("Sunrise/set")
+                Else
+                    .Add("Timer Start")
+                End If
+                .Add("Module")
+            End With
+
+            With TreeView1.Nodes(0).Nodes(1).Nodes
+                .Add("Engine Options")
+                .Add("Battery Settings")
+                .Add("Speed Settings")
+            End With
+
+            With TreeView1.Nodes(0).Nodes(2).Nodes
+                .Add("Gens Options")
+                .Add("Gens Voltage")
+                .Add("Gens Frequency")
+
+            End With
+
+            With TreeView1.Nodes(0).Nodes(4).Nodes
+                .Add("Engine Temperature")
+                .Add("Oil Pressure")
+                .Add("Fuel Level")
+                .Add("Config Sensor")
+            End With
+
+            TreeView1.Nodes.Add("Module Monitoring")
+            With TreeView1.Nodes(1).Nodes
+                .Add("State Display")
+                .Add("Power Display")
+                .Add("I/O Display")
+                .Add("Event Log")
+            End With
+
+            TreeView1.Nodes.Add("Module Adjust")
+            TreeView1.Nodes(2).Nodes.Add("Data/Time And Accumulation")
+            If PNodeIndex = 2 And ChildIndex = 1 Then
+                TreeView1.Nodes(2).Nodes.Add("Data Adjust")
+            End If
+        End If
+
+        ' Node tags are positional: each one goes to whatever node sits at that index, so any node
+        ' added, removed or reordered in either language branch must be matched here. Top-level
+        ' children step by 4096 (1052672 - 1048576), third-level children by 256 (1052928 -
+        ' 1052672).
+        TreeView1.Nodes(0).Tag = 1048576
+        TreeView1.Nodes(0).Nodes(0).Tag = 1048576
+        TreeView1.Nodes(0).Nodes(1).Tag = 1052672
+        TreeView1.Nodes(0).Nodes(2).Tag = 1056768
+        TreeView1.Nodes(0).Nodes(3).Tag = 1060864
+        TreeView1.Nodes(0).Nodes(4).Tag = 1064960
+        TreeView1.Nodes(0).Nodes(5).Tag = 1069056
+        TreeView1.Nodes(0).Nodes(6).Tag = 1073152
+        ' ALC708 has two extra children (10 in all, 9 otherwise). The last child, the module
+        ' settings node, gets 1085440 in both layouts, and 1081344 is used only by ALC708.
+        If InitValue(0) = "ALC708" Then
+            TreeView1.Nodes(0).Nodes(7).Tag = 1077248
+            TreeView1.Nodes(0).Nodes(8).Tag = 1081344
+            TreeView1.Nodes(0).Nodes(9).Tag = 1085440
+        Else
+            TreeView1.Nodes(0).Nodes(7).Tag = 1077248
+            TreeView1.Nodes(0).Nodes(8).Tag = 1085440
+        End If
+
+
+        TreeView1.Nodes(0).Nodes(1).Nodes(0).Tag = 1052672
+        TreeView1.Nodes(0).Nodes(1).Nodes(1).Tag = 1052928
+        TreeView1.Nodes(0).Nodes(1).Nodes(2).Tag = 1053184
+
+        TreeView1.Nodes(0).Nodes(2).Nodes(0).Tag = 1056768
+        TreeView1.Nodes(0).Nodes(2).Nodes(1).Tag = 1057024
+        TreeView1.Nodes(0).Nodes(2).Nodes(2).Tag = 1057280
+
+        TreeView1.Nodes(0).Nodes(4).Nodes(0).Tag = 1064960
+        TreeView1.Nodes(0).Nodes(4).Nodes(1).Tag = 1065216
+        TreeView1.Nodes(0).Nodes(4).Nodes(2).Tag = 1065472
+        TreeView1.Nodes(0).Nodes(4).Nodes(3).Tag = 1065728
+
+        TreeView1.Nodes(1).Tag = 1114112
+        TreeView1.Nodes(1).Nodes(0).Tag = 1114112
+        TreeView1.Nodes(1).Nodes(1).Tag = 1118208
+        TreeView1.Nodes(1).Nodes(2).Tag = 1122304
+        TreeView1.Nodes(1).Nodes(3).Tag = 1126400
+
+        TreeView1.Nodes(2).Tag = 1179648
+        TreeView1.Nodes(2).Nodes(0).Tag = 1179648
+
+        ' This must use the same condition as the one that adds the second calibration child, or
+        ' Nodes(2).Nodes(1) will not exist.
+        If PNodeIndex = 2 And ChildIndex = 1 Then TreeView1.Nodes(2).Nodes(1).Tag = 1183744
+
+        TreeView1.EndUpdate()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        Frm_About.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Both items are unchecked first so that only the clicked model stays checked. Unlike the New
+    ''' handler, this switches only the model and tree and does not reload default values.
+    ''' </summary>
+    Private Sub ToolStripMenuItemNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC704MenuItem.Click, ALC708MenuItem.Click
+        Dim Str As String = ""
+        Dim tempMenuItem As ToolStripMenuItem = sender
+        ALC704MenuItem.Checked = False
+        ALC708MenuItem.Checked = False
+
+        Select Case tempMenuItem.Name
+
+            Case "ALC704MenuItem"
+                ALC704MenuItem.Checked = True
+                Str = "ALC704"
+                InitValue(0) = Str
+                IndataConfig(196) = 704
+                Text = Str
+                TreeLanguage()
+
+
+            Case "ALC708MenuItem"
+                ALC708MenuItem.Checked = True
+                Str = "ALC708"
+                InitValue(0) = Str
+                IndataConfig(196) = 708
+                Text = Str
+                TreeLanguage()
+
+
+        End Select
+
+        ' Rebuilding the tree drops the old selection, so the root is expanded and selected again.
+        TreeView1.Nodes(0).Expand()
+        TreeView1.SelectedNode = TreeView1.Nodes(0)
+
+    End Sub
+
+    Private Sub 密码修改ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 操作权限ToolStripMenuItem.Click
+        If InPW.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+        Else
+            ' The settings dialog opens only if the password dialog was not cancelled and granted
+            ' an OperatePower above 0.
+            If OperatePower > 0 Then OperateSet.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click  '取消操作
+        If MsgBox(Info(ParaSet.info_Text.确定要取消), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok Then
+            CancelFlag = 0
+            ' DoEvents lets pending messages run so that code polling CancelFlag sees it cleared.
+            System.Windows.Forms.Application.DoEvents()
+        End If
+    End Sub
+
+
+    Private Sub 在线更新ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 在线更新ToolStripMenuItem.Click
+        Dim VerCur As String = My.Application.Info.Version.ToString, VerStr As String, VerName As String, Vercon As String, VerNum As String
+        Dim Result As MsgBoxResult
+        If My.Computer.Network.IsAvailable = True Then
+
+            ' GetPage sets NetErr, so it must be read after this call and not before.
+            Vercon = GetPage("http://www.vendor.example/ziliao.html")
+
+            If NetErr = True Then
+
+                MsgBox(Info(ParaSet.info_Text.网络检测失败))
+
+            Else
+
+                VerStr = VerCur
+                VerName = VerStr.Replace(".", "")
+                If Microsoft.VisualBasic.Len(Vercon) > 0 Then VerNum = Vercon.Substring(1, Microsoft.VisualBasic.Len(Vercon) - 1).Replace(".", "")
+
+                ' An empty result means no matching download link was found on the page.
+                If Microsoft.VisualBasic.Len(Vercon) = 0 Then
+
+                    If InitValue(1) = 0 Then
+                        MsgBox("该型号控制器的测试软件尚未上传," + Chr(13) + Chr(10) + _
+                        "请通知厂商添加!")
+                    ElseIf InitValue(1) = 1 Then
+                        MsgBox("Doesn't upload this type of module's test soft," + Chr(13) + Chr(10) + _
+                        "and please inform vendors to add!")
+                    End If
+
+                ElseIf VerName < VerNum Then
+                    If InitValue(1) = 0 Then
+                        Result = MsgBox("当前版本:V" + VerCur + Chr(13) + Chr(10) + _
+                        "最新版本:" + Vercon + Chr(13) + Chr(10) + _
+                        "您确定要更新吗?", MsgBoxStyle.OkCancel)
+                    ElseIf InitValue(1) = 1 Then
+                        Result = MsgBox("Current Version:V" + VerCur + Chr(13) + Chr(10) + _
+                       "Latest Version:" + Vercon + Chr(13) + Chr(10) + _
+                       "Are you sure you want to update it?", MsgBoxStyle.OkCancel)
+                    End If
+
+                    If Result = vbOK Then
+                        ' Vercon is escaped before it is appended to the download URL, which
+                        ' explorer.exe then opens.
+                        Microsoft.VisualBasic.Shell("explorer.exe http://www.vendor.example/soft/shuomingshu/ALC700" & Uri.EscapeDataString(Vercon) & ".rar")
+
+                    ElseIf Result = MsgBoxResult.Cancel Then
+                        Exit Sub
+                    End If
+
+                Else
+                    If InitValue(1) = 0 Then
+                        MsgBox("当前版本:V" + VerCur + Chr(13) + Chr(10) + _
+                        "您的测试软件已经是最新版本!")
+                    ElseIf InitValue(1) = 1 Then
+                        MsgBox("Current Version:V" + VerCur + Chr(13) + Chr(10) + _
+                       "Your test software is the latest version!")
+                    End If
+                    Exit Sub
+                End If
+            End If
+        Else
+
+            MsgBox(Info(ParaSet.info_Text.网络检测失败))
+            Exit Sub
+
+        End If
+    End Sub
+
+
+    Public Function GetPage(ByVal WebUrl As String) As String
+        Dim NResult As String = WebUrl
+        Dim r As HttpWebRequest
+        Dim txtReture As String = ""
+        Dim Myres As HttpWebResponse
+        Dim sr As IO.StreamReader
+        Dim url As System.Uri = New Uri(NResult)
+
+        ' The captured part is the text between the ALC700 prefix and the closing .rar" of the
+        ' link.
+        Dim patten1 As String = "soft/shuomingshu/ALC700(.*?).rar" & Chr(34)
+
+        Dim patten2 As String = "soft/shuomingshu/ALC700"
+        Dim Regex As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(patten1, System.Text.RegularExpressions.RegexOptions.Multiline)
+        Dim linebuf As String = ""
+        Try
+            'HTTP请求获取页面源代码
+            r = WebRequest.Create(url)
+            r.Method = "GET"
+            Myres = r.GetResponse
+            r.KeepAlive = False
+            ' The page is decoded as GB2312.
+            sr = New IO.StreamReader(Myres.GetResponseStream, System.Text.Encoding.GetEncoding("GB2312"))
+            ' The loop stops at the first line whose match ends in a literal .rar". Lines with no
+            ' match reset linebuf, so a page with no link returns an empty string.
+            While Not sr.EndOfStream()
+                linebuf = sr.ReadLine()
+                If Regex.IsMatch(linebuf) Then
+                    linebuf = Regex.Match(linebuf).Value
+                    If linebuf.Contains(".rar" & Chr(34)) = True Then
+
+                        linebuf = linebuf.Replace(patten2, "")
+                        linebuf = linebuf.Replace(".rar" & Chr(34), "")
+                        Exit While
+                    End If
+                Else
+                    linebuf = ""
+                End If
+
+            End While
+            Myres.Close()
+            ' NetErr is a field that persists between calls, so a successful read must clear it.
+            NetErr = False
+            Return linebuf
+        Catch ex As Exception
+            NetErr = True
+            Return linebuf
+        End Try
+
+
+    End Function
+
+
+    Private Sub ALC700ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC708MenuItem2.Click, ALC704MenuItem2.Click, ALC704MenuItem1.Click    '新建
+        If MsgBox(Info(ParaSet.info_Text.新建), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok Then
+            Dim Str As String = ""
+            Dim tempMenuItem As ToolStripMenuItem = sender
+
+            Select Case tempMenuItem.Name
+
+                Case "ALC704MenuItem1", "ALC704MenuItem2"
+                    Str = "ALC704"
+                    IndataConfig(196) = 704
+
+                Case "ALC708MenuItem1", "ALC708MenuItem2"
+                    Str = "ALC708"
+                    IndataConfig(196) = 708
+
+            End Select
+            InitValue(0) = Str
+            Me.Text = Str
+            ' The defaults must be built before they are copied over the working array from index
+            ' 0.
+            Initial_Value.InitConfig_Init()
+            InitConfig.CopyTo(IndataConfig, 0)
+            ReadWriteFlag = 1
+            fr.Enabled = False
+            fr.Enabled = True
+            TreeLanguage()
+            ' A new configuration starts with this box and its label hidden and the text emptied.
+            ToolStripTextBox4.Visible = False
+            ToolStripLabel4.Visible = False
+            ToolStripTextBox4.Text = ""
+            TreeView1.Nodes(0).Expand()
+            TreeView1.SelectedNode = TreeView1.Nodes(0)
+        End If
+    End Sub
+
+
+    Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
+        Fun_Name_init()
+        Call printButton_Click()
+    End Sub
+
+End Class
