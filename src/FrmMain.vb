@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.IO.Ports
 
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -373,7 +374,7 @@ Partial Public Class FrmMain
     End Function
 
 
-    Private Sub ALC700ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC708MenuItem2.Click, ALC704MenuItem2.Click, ALC704MenuItem1.Click    '新建
+    Private Sub ALC700ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC708MenuItem2.Click, ALC704MenuItem2.Click, ALC704MenuItem1.Click, ALC708MenuItem1.Click    '新建
         If MsgBox(Info(ParaSet.info_Text.新建), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok Then
             Dim Str As String = ""
             Dim tempMenuItem As ToolStripMenuItem = sender
@@ -412,6 +413,208 @@ Partial Public Class FrmMain
     Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
         Fun_Name_init()
         Call printButton_Click()
+    End Sub
+
+    ''' <summary>
+    ''' The config file opened or last saved; Save writes to it, Save As when there is none yet.
+    ''' </summary>
+    Dim ConfigFile As String = ""
+
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Works()
+        ' Works sets 9600; the rate saved in Init.ini is the one used.
+        SetBaudRate(InitValue(3))
+        ListPorts()
+        changeLanguage(IIf(InitValue(1) = 0, "zh-CN", "en"), Me)
+        ALC704MenuItem.Checked = InitValue(0) = "ALC704"
+        ALC708MenuItem.Checked = InitValue(0) = "ALC708"
+        中文ToolStripMenuItem.Checked = InitValue(1) = 0
+        英文ToolStripMenuItem.Checked = InitValue(1) = 1
+        Text = InitValue(0)
+        TreeLanguage()
+        TreeView1.Nodes(0).Expand()
+        ' The start page is State Display.
+        TreeView1.SelectedNode = TreeView1.Nodes(1).Nodes(0)
+    End Sub
+
+    Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
+        TmrMain.Enabled = False
+        ALC700_Main()
+        TmrMain.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens the page of the selected node as the one MDI child; nodes without a page keep the
+    ''' page that is open.
+    ''' </summary>
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        Tag_treeview = CInt(e.Node.Tag)
+        Select Case Tag_treeview
+            Case &H105000
+                Input_Frm_Num = 1
+                ShowPage(Frm_Input)
+            Case &H107000
+                ShowPage(Frm_GSM)
+            Case &H110000
+                ShowPage(Frm_ALC700_Data)
+            Case &H113000
+                ShowPage(Frm_ALC700_Event)
+            Case &H120000
+                ShowPage(Frm_Calibrate_DateTime)
+        End Select
+    End Sub
+
+    Private Sub ShowPage(ByVal page As Form)
+        If page Is fr Then Exit Sub
+        If fr IsNot Nothing Then fr.Close()
+        fr = page
+        fr.MdiParent = Me
+        fr.WindowState = FormWindowState.Maximized
+        fr.Show()
+    End Sub
+
+    Private Sub 语言ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 中文ToolStripMenuItem.Click, 英文ToolStripMenuItem.Click
+        InitValue(1) = IIf(sender Is 中文ToolStripMenuItem, 0, 1)
+        中文ToolStripMenuItem.Checked = InitValue(1) = 0
+        英文ToolStripMenuItem.Checked = InitValue(1) = 1
+        changeLanguage(IIf(InitValue(1) = 0, "zh-CN", "en"), Me)
+        TreeLanguage()
+        TreeView1.Nodes(0).Expand()
+        AlarmName()
+        SaveConfig()
+    End Sub
+
+    ''' <summary>
+    ''' Lists "USB", the machine's serial ports and the port of Init.ini under 端口U, checking
+    ''' InitValue(2).
+    ''' </summary>
+    Private Sub ListPorts() Handles 端口UToolStripMenuItem.DropDownOpening
+        Dim Names As New List(Of String)
+        Names.Add("USB")
+        Names.AddRange(SerialPort.GetPortNames())
+        If Not Names.Contains(InitValue(2)) Then Names.Add(InitValue(2))
+        端口UToolStripMenuItem.DropDownItems.Clear()
+        For Each PortName As String In Names
+            Dim item As New ToolStripMenuItem(PortName)
+            item.Checked = PortName = InitValue(2)
+            AddHandler item.Click, AddressOf PortItem_Click
+            端口UToolStripMenuItem.DropDownItems.Add(item)
+        Next
+    End Sub
+
+    Private Sub PortItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        InitValue(2) = CType(sender, ToolStripMenuItem).Text
+        For Each item As ToolStripMenuItem In 端口UToolStripMenuItem.DropDownItems
+            item.Checked = item Is sender
+        Next
+        ' The next step starts again at case 1, whose OpenCom opens the chosen port.
+        If COM.IsOpen Then COM.Close()
+        Com_Err = False
+        WorkNum = 0
+        SaveConfig()
+    End Sub
+
+    Private Sub BaudRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click
+        SetBaudRate(CType(sender, ToolStripMenuItem).Text)
+        SaveConfig()
+    End Sub
+
+    Private Sub SetBaudRate(ByVal Rate As String)
+        For Each item As ToolStripMenuItem In BRToolStripMenuItem1.DropDownItems
+            item.Checked = item.Text = Rate
+        Next
+        InitValue(3) = Rate
+        COM.BaudRate = CInt(Rate)
+    End Sub
+
+    Private Sub 读取配置RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click
+        ToolStripProgressBar1.Value = 0
+        ToolStripProgressBar1.Visible = True
+        ComCmd.RConfig = True
+        WorkNum = 4
+    End Sub
+
+    Private Sub 写入配置WToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 写入配置WToolStripMenuItem.Click
+        If MsgBox(Info(ParaSet.info_Text.确认将配置写入模块_非专业人员请勿操作), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok Then
+            ComCmd.WConfig = True
+            WorkNum = 5
+        End If
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, OpenToolStripButton.Click
+        Dim dlg As New OpenFileDialog
+        dlg.Filter = "*.hgm|*.hgm"
+        If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then OpenConfig(dlg.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a config file: the model "ALC704" or "ALC708" on the first line, then the
+    ''' IndataConfig words one a line.
+    ''' </summary>
+    Public Sub OpenConfig(ByVal FileName As String)
+        Dim Lines() As String
+        Dim Words(IndataConfig.GetUpperBound(0)) As UInt16
+        Try
+            Lines = IO.File.ReadAllLines(FileName)
+            If Lines.Length = 0 OrElse (Lines(0) <> "ALC704" And Lines(0) <> "ALC708") Then
+                MsgBox(Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Critical, Info(ParaSet.info_Text.错误))
+                Exit Sub
+            End If
+            For i As Integer = 0 To Words.GetUpperBound(0)
+                Words(i) = CUShort(Lines(i + 1))
+            Next
+        Catch ex As Exception
+            MsgBox(Info(ParaSet.info_Text.打开文件时出错), MsgBoxStyle.Critical, Info(ParaSet.info_Text.错误))
+            Exit Sub
+        End Try
+        Words.CopyTo(IndataConfig, 0)
+        ConfigFile = FileName
+        InitValue(0) = Lines(0)
+        Text = InitValue(0) & "  " & IO.Path.GetFileName(FileName)
+        ALC704MenuItem.Checked = InitValue(0) = "ALC704"
+        ALC708MenuItem.Checked = InitValue(0) = "ALC708"
+        TreeLanguage()
+        TreeView1.Nodes(0).Expand()
+        ReadWriteFlag = 1
+        fr.Enabled = False
+        fr.Enabled = True
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+        If ConfigFile = "" Then
+            另存为ToolStripMenuItem.PerformClick()
+        Else
+            SaveConfigFile(ConfigFile)
+        End If
+    End Sub
+
+    Private Sub 另存为ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
+        Dim dlg As New SaveFileDialog
+        dlg.Filter = "*.hgm|*.hgm"
+        If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then SaveConfigFile(dlg.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' The open page writes its controls back first, then the model and the IndataConfig words
+    ''' are written one a line.
+    ''' </summary>
+    Public Sub SaveConfigFile(ByVal FileName As String)
+        ReadWriteFlag = 2
+        fr.Enabled = False
+        fr.Enabled = True
+        Dim Lines As New List(Of String)
+        Lines.Add(InitValue(0))
+        For Each Word As UInt16 In IndataConfig
+            Lines.Add(Word.ToString())
+        Next
+        IO.File.WriteAllLines(FileName, Lines)
+        ConfigFile = FileName
+        Text = InitValue(0) & "  " & IO.Path.GetFileName(FileName)
+        MsgBox(Info(ParaSet.info_Text.文件保存成功), MsgBoxStyle.Information, Info(ParaSet.info_Text.保存))
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Close()
     End Sub
 
 End Class
