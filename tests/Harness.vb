@@ -1,5 +1,6 @@
 Imports System.Collections.Concurrent
 Imports System.Threading
+Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -13,6 +14,7 @@ Module Harness
     Public Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     Public Password As String = Nothing
+    Public NewPassword() As String = Nothing
     Private ReadOnly Work As New BlockingCollection(Of System.Action)
     Private UiThread As Thread
     Private Closer As Windows.Forms.Timer
@@ -46,6 +48,7 @@ Module Harness
                          Messages.Clear()
                          Answer = DialogResult.OK
                          Password = Nothing
+                         NewPassword = Nothing
                          action()
                      Catch ex As Exception
                          failure = ex
@@ -70,26 +73,55 @@ Module Harness
         AddHandler Closer.Tick, AddressOf CloseDialogs
         Closer.Start()
         Main.Show()
+        ' The tests run the polling steps themselves.
+        Main.TmrMain.Enabled = False
         Application.DoEvents()
     End Sub
 
     Private Sub CloseDialogs(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = Answer
-                Exit For
-            ElseIf TypeOf f Is InPW AndAlso f.Visible Then
-                If Password Is Nothing Then
-                    f.DialogResult = DialogResult.Cancel
-                Else
-                    CType(f, InPW).TextBox1.Text = Password
-                    CType(f, InPW).OK_Button.PerformClick()
-                End If
-                Exit For
-            End If
-        Next
+        ' The dialog opened last is the one waiting for an answer.
+        Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+        If f Is Nothing Then Exit Sub
+        If f.GetType().Name = "MessageBoxForm" Then
+            Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+            f.DialogResult = Answer
+        ElseIf TypeOf f Is InPW AndAlso Password IsNot Nothing Then
+            CType(f, InPW).TextBox1.Text = Password
+            ' Clicked after this tick, so that a message the click shows is answered too.
+            f.BeginInvoke(New MethodInvoker(AddressOf CType(f, InPW).OK_Button.PerformClick))
+        ElseIf TypeOf f Is OperateSet AndAlso NewPassword IsNot Nothing Then
+            CType(f, OperateSet).TextBox1.Text = NewPassword(0)
+            CType(f, OperateSet).TextBox2.Text = NewPassword(1)
+            NewPassword = Nothing
+            f.BeginInvoke(New MethodInvoker(AddressOf CType(f, OperateSet).OK_Button.PerformClick))
+        ElseIf TypeOf f Is InPW OrElse TypeOf f Is OperateSet Then
+            f.DialogResult = DialogResult.Cancel
+        Else
+            f.DialogResult = Answer
+        End If
     End Sub
+
+    ''' <summary>Lets the UI thread run its timers for the given time.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer, Optional ByVal until As Func(Of Boolean) = Nothing)
+        Dim t As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < t AndAlso (until Is Nothing OrElse Not until())
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Starts polling from case 1 and runs it up to the first status poll.</summary>
+    Public Sub Connect()
+        WorkNum = 0
+        Steps(3)
+    End Sub
+
+    ''' <summary>Opens the page of a tree node, as a click on it does.</summary>
+    Public Function Open(ByVal node As TreeNode) As Form
+        Main.TreeView1.SelectedNode = node
+        Application.DoEvents()
+        Return Main.fr
+    End Function
 
     ''' <summary>Runs polling steps until the condition holds, at most the given number.</summary>
     Public Sub Steps(ByVal count As Integer, Optional ByVal until As Func(Of Boolean) = Nothing)
