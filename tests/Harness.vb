@@ -69,6 +69,7 @@ Module Harness
     Private Sub StartProgram()
         Environment.SetEnvironmentVariable("ALC700_CONTROLLER", IO.Path.Combine(Folder, "controller.txt"))
         IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Init.ini"))
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(AddressOf CloseProgram)
         Closer = New Windows.Forms.Timer With {.Interval = 50}
         AddHandler Closer.Tick, AddressOf CloseDialogs
         Closer.Start()
@@ -76,6 +77,15 @@ Module Harness
         ' The tests run the polling steps themselves.
         Main.TmrMain.Enabled = False
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Disposes every window before the process ends, as closing the program does.</summary>
+    Private Sub CloseProgram()
+        Closer.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Main.Dispose()
     End Sub
 
     Private Sub CloseDialogs(ByVal sender As Object, ByVal e As EventArgs)
