@@ -52,6 +52,7 @@ Partial Public Class FrmMain
 				End If
 				' Case labels are offsets from parameter 15, so parameter i is matched by label i
 				' - 15. For example, i = 23 hits Case 8 and i = 77 hits Case 62.
+				Try
 				Select Case i - 15
 					' A stored value other than 0 or 1 matches neither branch. The line then keeps
 					' the plain "name=value" text set just above.
@@ -333,6 +334,9 @@ Partial Public Class FrmMain
                         '倍数设置
                         txt = GetName(i) & "=" + Format(IndataConfig(i) / 10, "0.0")
                 End Select
+				Catch ex As IndexOutOfRangeException
+					' A value beyond its name table keeps the plain "name=value" text built above.
+				End Try
                 ' One entry is stored per pass, so iii always equals i in this loop.
                 ItemsTxt(iii) = txt
                 i = i + 1
