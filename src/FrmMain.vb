@@ -340,8 +340,8 @@ Partial Public Class FrmMain
             'HTTP请求获取页面源代码
             r = WebRequest.Create(url)
             r.Method = "GET"
-            Myres = r.GetResponse
             r.KeepAlive = False
+            Myres = r.GetResponse
             ' The page is decoded as GB2312.
             sr = New IO.StreamReader(Myres.GetResponseStream, System.Text.Encoding.GetEncoding("GB2312"))
             ' The loop stops at the first line whose match ends in a literal .rar". Lines with no

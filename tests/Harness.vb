@@ -1,6 +1,6 @@
 Imports System.Collections.Concurrent
 Imports System.Threading
-Imports System.Linq
+
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

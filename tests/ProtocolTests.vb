@@ -24,4 +24,26 @@ Public Class ProtocolTests
                         Assert.Equal("Light Output 8", GetActionName(143))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LabelTextSurvivesTheControllerEncoding()
+        Harness.Run(Sub()
+                        Set_Str_Name(303, "水温高A1", 2)
+                        Assert.Equal("水温高A1", Get_Str_Name(303, 2))
+                        ' A character missing from fonts.h takes its two bytes as spaces.
+                        Set_Str_Name(303, "A龘B", 2)
+                        Assert.Equal("A  B", Get_Str_Name(303, 2))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RequestTheControllerRefusesFailsTheLink()
+        Harness.Run(Sub()
+                        Connect()
+                        Assert.False(ReadWriteData(ModAddr, 12, 99, 1, 0))
+                        Assert.True(ComData_Err)
+                        Assert.True(ReadWriteData(ModAddr, 3, 0, 1, 0))
+                        Assert.False(ComData_Err)
+                    End Sub)
+    End Sub
 End Class

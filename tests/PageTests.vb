@@ -1,0 +1,87 @@
+''' <summary>The pages the tree opens: digital inputs, timer/SMS start, event log, calibration.</summary>
+Public Class PageTests
+    <Fact>
+    Public Sub DigitalInputsPageWritesBackToTheConfig()
+        Harness.Run(Sub()
+                        Main.ALC708MenuItem1.PerformClick()
+                        Dim page As Frm_Input = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(5)), Frm_Input)
+                        page.ComboBox35.SelectedIndex = 2
+                        Main.SaveConfigFile(IO.Path.Combine(Folder, "inputs.hgm"))
+                        Assert.Equal(2, (IndataConfig(&H99 + 1) >> 8) And 15)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DigitalInputsPageRefusesAFunctionAlreadyUsed()
+        Harness.Run(Sub()
+                        Main.ALC708MenuItem1.PerformClick()
+                        Dim page As Frm_Input = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(5)), Frm_Input)
+                        Dim used As Integer = page.ComboBox2.SelectedIndex
+                        Assert.True(used > 1)
+                        Messages.Clear()
+                        page.ComboBox32.SelectedIndex = used
+                        Assert.Contains(Info(info_Text.同样的设置已经存在输入口) & " 1", Messages)
+                        Assert.NotEqual(used, page.ComboBox32.SelectedIndex)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TimerStartPageWritesBackToTheConfig()
+        Harness.Run(Sub()
+                        Main.ALC708MenuItem1.PerformClick()
+                        Dim page As Frm_GSM = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(7)), Frm_GSM)
+                        Assert.True(page.GroupBox2.Visible)
+                        page.DateTimePicker33.Value = New Date(2013, 9, 8, 7, 45, 0)
+                        page.TextBox1.Text = "+8613900001111"
+                        Main.SaveConfigFile(IO.Path.Combine(Folder, "gsm.hgm"))
+                        Assert.Equal(&H72D, CInt(IndataConfig(202)))
+                        Assert.Equal(&HB861, CInt(IndataConfig(226)))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EventLogReadsNewestFirstAndClears()
+        Harness.Run(Sub()
+                        InitValue(1) = 0
+                        Dim page As Frm_ALC700_Event = CType(Harness.Open(Main.TreeView1.Nodes(1).Nodes(3)), Frm_ALC700_Event)
+                        Connect()
+                        page.Read_Button.PerformClick()
+                        Steps(1)
+                        Assert.Contains(Info(info_Text.读历史记录成功), Messages)
+                        Assert.Equal(3, page.DataGridView1.Rows.Count)
+                        Dim first As DataGridViewRow = page.DataGridView1.Rows(0)
+                        Assert.Equal(Info(info_Text.跳闸停机报警), first.Cells(0).Value)
+                        Assert.Equal("发电过流跳闸报警停机", first.Cells(1).Value)
+                        Assert.Equal("2026-12-10", first.Cells(2).Value)
+                        Assert.Equal("09:00:00", first.Cells(3).Value)
+                        Assert.Equal("温度高报警停机", page.DataGridView1.Rows(2).Cells(1).Value)
+                        OperatePower = 1
+                        page.Clear_Button.PerformClick()
+                        Steps(1)
+                        Assert.Contains(Info(info_Text.清除历史记录成功), Messages)
+                        Assert.Equal(0, page.DataGridView1.Rows.Count)
+                        Assert.Equal(0, USB_HID.Events.Count)
+                        Messages.Clear()
+                        page.Read_Button.PerformClick()
+                        Steps(1)
+                        Assert.Equal({Info(info_Text.读历史记录成功)}, Messages.ToArray())
+                        Assert.Equal(0, page.DataGridView1.Rows.Count)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationSetsTheControllerClock()
+        Harness.Run(Sub()
+                        Dim page As Frm_Calibrate_DateTime = CType(Harness.Open(Main.TreeView1.Nodes(2).Nodes(0)), Frm_Calibrate_DateTime)
+                        Connect()
+                        Pump(2000, Function() page.TimeSet_Command.Enabled)
+                        page.DateTimePicker1.Value = New Date(2027, 3, 4)
+                        page.DateTimePicker2.Value = New Date(2027, 3, 4, 5, 6, 7)
+                        OperatePower = 0
+                        Password = ""
+                        page.TimeSet_Command.PerformClick()
+                        Steps(1)
+                        Assert.Equal(New UInt16() {27, 3, 4, 5, 6, 7}, USB_HID.Registers.Skip(&HA).Take(6).ToArray())
+                    End Sub)
+    End Sub
+End Class
