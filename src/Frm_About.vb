@@ -2,16 +2,11 @@
 ''' About dialog: the program's name and version, in the current language.
 ''' </summary>
 Public Class Frm_About
-    Inherits System.Windows.Forms.Form
+    Inherits DialogForm
     Friend WithEvents Label1 As New Label
     Friend WithEvents OK_Button As New Button
 
     Public Sub New()
-        FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
-        MaximizeBox = False
-        MinimizeBox = False
-        ShowInTaskbar = False
-        StartPosition = FormStartPosition.CenterParent
         ClientSize = New Size(260, 110)
         Label1.SetBounds(12, 12, 236, 50)
         OK_Button.SetBounds(173, 72, 75, 25)

@@ -4,18 +4,13 @@
 ''' other password leaves 0. Cancel closes with DialogResult.Cancel.
 ''' </summary>
 Public Class InPW
-    Inherits System.Windows.Forms.Form
+    Inherits DialogForm
     Friend WithEvents Label1 As New Label
     Friend WithEvents TextBox1 As New TextBox
     Friend WithEvents OK_Button As New Button
     Friend WithEvents Cancel_Button As New Button
 
     Public Sub New()
-        FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
-        MaximizeBox = False
-        MinimizeBox = False
-        ShowInTaskbar = False
-        StartPosition = FormStartPosition.CenterParent
         ClientSize = New Size(270, 90)
         Label1.SetBounds(12, 16, 80, 20)
         TextBox1.SetBounds(95, 13, 160, 20)

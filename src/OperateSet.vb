@@ -3,7 +3,7 @@
 ''' 2 Technician1, 3 Technician2) and saves it to Init.ini.
 ''' </summary>
 Public Class OperateSet
-    Inherits System.Windows.Forms.Form
+    Inherits DialogForm
     Friend WithEvents Label1 As New Label
     Friend WithEvents Label2 As New Label
     Friend WithEvents TextBox1 As New TextBox
@@ -12,11 +12,6 @@ Public Class OperateSet
     Friend WithEvents Cancel_Button As New Button
 
     Public Sub New()
-        FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
-        MaximizeBox = False
-        MinimizeBox = False
-        ShowInTaskbar = False
-        StartPosition = FormStartPosition.CenterParent
         ClientSize = New Size(290, 115)
         Label1.SetBounds(12, 16, 100, 20)
         TextBox1.SetBounds(115, 13, 160, 20)

@@ -29,7 +29,7 @@ Public Class ConfigLinkTests
                         ' A word changed on the controller but not here must not be overwritten.
                         USB_HID.Registers(256 + 30) = 999
                         OperatePower = 0
-                        OperatePW(1, 0) = ""
+                        SetPasswords("", "", "")
                         Password = ""
                         Main.写入配置WToolStripMenuItem.PerformClick()
                         Steps(1)
@@ -46,17 +46,13 @@ Public Class ConfigLinkTests
                         Dim before As UInt16 = USB_HID.Registers(256 + 21)
                         IndataConfig(21) = CUShort(before + 1)
                         OperatePower = 0
-                        OperatePW(1, 0) = "eng"
-                        OperatePW(0, 0) = "t1"
-                        OperatePW(0, 1) = "t2"
+                        SetPasswords("eng", "t1", "t2")
                         Password = "wrong"
                         Main.写入配置WToolStripMenuItem.PerformClick()
                         Steps(1)
                         Assert.Contains(Info(info_Text.密码错误或无权操作), Messages)
                         Assert.Equal(before, USB_HID.Registers(256 + 21))
-                        OperatePW(1, 0) = ""
-                        OperatePW(0, 0) = ""
-                        OperatePW(0, 1) = ""
+                        SetPasswords("", "", "")
                     End Sub)
     End Sub
 

@@ -126,6 +126,13 @@ Module Harness
         Steps(3)
     End Sub
 
+    ''' <summary>Sets the Engineer, Technician1 and Technician2 passwords.</summary>
+    Public Sub SetPasswords(ByVal engineer As String, ByVal technician1 As String, ByVal technician2 As String)
+        OperatePW(1, 0) = engineer
+        OperatePW(0, 0) = technician1
+        OperatePW(0, 1) = technician2
+    End Sub
+
     ''' <summary>Opens the page of a tree node, as a click on it does.</summary>
     Public Function Open(ByVal node As TreeNode) As Form
         Main.TreeView1.SelectedNode = node

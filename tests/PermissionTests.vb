@@ -3,9 +3,7 @@ Public Class PermissionTests
     <Fact>
     Public Sub EachPasswordGrantsItsLevel()
         Harness.Run(Sub()
-                        OperatePW(1, 0) = "eng"
-                        OperatePW(0, 0) = "t1"
-                        OperatePW(0, 1) = "t2"
+                        SetPasswords("eng", "t1", "t2")
                         Dim dialog As InPW = ALC700.My.MyProject.Forms.InPW
                         For Each pair In {Tuple.Create("eng", 1), Tuple.Create("t1", 2), Tuple.Create("t2", 3), Tuple.Create("nope", 0)}
                             Password = pair.Item1
@@ -21,9 +19,7 @@ Public Class PermissionTests
     <Fact>
     Public Sub PermissionMenuChangesThatLevelsPassword()
         Harness.Run(Sub()
-                        OperatePW(1, 0) = "eng"
-                        OperatePW(0, 0) = "t1"
-                        OperatePW(0, 1) = "t2"
+                        SetPasswords("eng", "t1", "t2")
                         Password = "t1"
                         NewPassword = {"a", "b"}
                         Main.操作权限ToolStripMenuItem.PerformClick()
@@ -37,9 +33,7 @@ Public Class PermissionTests
                         OperatePW(0, 0) = ""
                         ReadInitValue()
                         Assert.Equal("new1", OperatePW(0, 0))
-                        OperatePW(1, 0) = ""
-                        OperatePW(0, 0) = ""
-                        OperatePW(0, 1) = ""
+                        SetPasswords("", "", "")
                         SaveConfig()
                     End Sub)
     End Sub
