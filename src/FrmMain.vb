@@ -426,15 +426,20 @@ Partial Public Class FrmMain
         SetBaudRate(InitValue(3))
         ListPorts()
         changeLanguage(IIf(InitValue(1) = 0, "zh-CN", "en"), Me)
-        ALC704MenuItem.Checked = InitValue(0) = "ALC704"
-        ALC708MenuItem.Checked = InitValue(0) = "ALC708"
-        中文ToolStripMenuItem.Checked = InitValue(1) = 0
-        英文ToolStripMenuItem.Checked = InitValue(1) = 1
+        CheckMenus()
         Text = InitValue(0)
         TreeLanguage()
         TreeView1.Nodes(0).Expand()
         ' The start page is State Display.
         TreeView1.SelectedNode = TreeView1.Nodes(1).Nodes(0)
+    End Sub
+
+    ''' <summary>Checks the model and language menu items that InitValue holds.</summary>
+    Private Sub CheckMenus()
+        ALC704MenuItem.Checked = InitValue(0) = "ALC704"
+        ALC708MenuItem.Checked = InitValue(0) = "ALC708"
+        中文ToolStripMenuItem.Checked = InitValue(1) = 0
+        英文ToolStripMenuItem.Checked = InitValue(1) = 1
     End Sub
 
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
@@ -475,8 +480,7 @@ Partial Public Class FrmMain
 
     Private Sub 语言ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 中文ToolStripMenuItem.Click, 英文ToolStripMenuItem.Click
         InitValue(1) = IIf(sender Is 中文ToolStripMenuItem, 0, 1)
-        中文ToolStripMenuItem.Checked = InitValue(1) = 0
-        英文ToolStripMenuItem.Checked = InitValue(1) = 1
+        CheckMenus()
         changeLanguage(IIf(InitValue(1) = 0, "zh-CN", "en"), Me)
         TreeLanguage()
         TreeView1.Nodes(0).Expand()
@@ -571,8 +575,7 @@ Partial Public Class FrmMain
         ConfigFile = FileName
         InitValue(0) = Lines(0)
         Text = InitValue(0) & "  " & IO.Path.GetFileName(FileName)
-        ALC704MenuItem.Checked = InitValue(0) = "ALC704"
-        ALC708MenuItem.Checked = InitValue(0) = "ALC708"
+        CheckMenus()
         TreeLanguage()
         TreeView1.Nodes(0).Expand()
         ReadWriteFlag = 1
