@@ -81,6 +81,8 @@ Module USB_HID
                 Next
             Case 6
                 Registers(Start) = CUShort(Num)
+                ' A clock setting written to 10..15 becomes the controller's clock, read at 49..54.
+                If Start >= 10 And Start <= 15 Then Registers(Start + 39) = CUShort(Num)
                 ' Writing 0 to the event counter (734, or 630 in the short layout) empties the records.
                 If (Start = 734 Or Start = 630) And Num = 0 Then Events.Clear()
                 SetEventCount()

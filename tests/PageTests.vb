@@ -6,7 +6,9 @@ Public Class PageTests
                         Main.ALC708MenuItem1.PerformClick()
                         Dim page As Frm_Input = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(5)), Frm_Input)
                         page.ComboBox35.SelectedIndex = 2
-                        Main.SaveConfigFile(IO.Path.Combine(Folder, "inputs.hgm"))
+                        page.ComboBox1.Text = "Pump fault"
+                        Harness.Open(Main.TreeView1.Nodes(1).Nodes(0))
+                        Assert.Equal("Pump fault", Trim(Get_Str_Name(303, 2, 9)))
                         Assert.Equal(2, (IndataConfig(&H99 + 1) >> 8) And 15)
                     End Sub)
     End Sub
@@ -29,8 +31,10 @@ Public Class PageTests
     Public Sub TimerStartPageWritesBackToTheConfig()
         Harness.Run(Sub()
                         Main.ALC708MenuItem1.PerformClick()
+                        IndataConfig(205) = 0
                         Dim page As Frm_GSM = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(7)), Frm_GSM)
                         Assert.True(page.GroupBox2.Visible)
+                        Assert.False(page.Panel2.Enabled)
                         page.DateTimePicker33.Value = New Date(2013, 9, 8, 7, 45, 0)
                         page.TextBox1.Text = "+8613900001111"
                         Main.SaveConfigFile(IO.Path.Combine(Folder, "gsm.hgm"))
@@ -82,6 +86,14 @@ Public Class PageTests
                         page.TimeSet_Command.PerformClick()
                         Steps(1)
                         Assert.Equal(New UInt16() {27, 3, 4, 5, 6, 7}, USB_HID.Registers.Skip(&HA).Take(6).ToArray())
+                        For Each typed As Integer In {7, 8}
+                            page.NumericUpDown1.Focus()
+                            page.NumericUpDown1.Text = typed
+                            page.RunNumSet_Command.Focus()
+                            page.RunNumSet_Command.PerformClick()
+                            Steps(1)
+                            Assert.Equal(typed, CInt(USB_HID.Registers(&H2DB)))
+                        Next
                     End Sub)
     End Sub
 End Class
