@@ -322,6 +322,7 @@ WriteConfig1:
                         FrmMain.ToolStripLabel4.Text = IIf(InitValue(1) = 1, "Current Module:", "当前模块：")
                         FrmMain.ToolStripLabel4.Visible = True
                         FrmMain.ToolStripTextBox4.Visible = True
+                        FrmMain.ToolStripTextBox4.Text = InitValue(0)
                         MsgBox(Info(info_Text.读取配置完成), MsgBoxStyle.Information, Info(info_Text.提示))
                     Else
                         MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))

@@ -111,6 +111,7 @@ Partial Class FrmMain
         Me.ToolStripLabel4.Visible = False
         Me.ToolStripTextBox4.ReadOnly = True
         Me.ToolStripTextBox4.Visible = False
+        Me.ToolStripTextBox4.Size = New System.Drawing.Size(100, 25)
         '
         'StatusStrip1
         '

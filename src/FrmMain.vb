@@ -392,6 +392,8 @@ Partial Public Class FrmMain
             End Select
             InitValue(0) = Str
             Me.Text = Str
+            ConfigFile = ""
+            CheckMenus()
             ' The defaults must be built before they are copied over the working array from index
             ' 0.
             Initial_Value.InitConfig_Init()
@@ -571,13 +573,15 @@ Partial Public Class FrmMain
             MsgBox(Info(ParaSet.info_Text.打开文件时出错), MsgBoxStyle.Critical, Info(ParaSet.info_Text.错误))
             Exit Sub
         End Try
-        Words.CopyTo(IndataConfig, 0)
         ConfigFile = FileName
         InitValue(0) = Lines(0)
         Text = InitValue(0) & "  " & IO.Path.GetFileName(FileName)
         CheckMenus()
+        ' The rebuilt tree may close the open page, which writes its values back: take the
+        ' file's words after that, then reload the page that is open.
         TreeLanguage()
         TreeView1.Nodes(0).Expand()
+        Words.CopyTo(IndataConfig, 0)
         ReadWriteFlag = 1
         fr.Enabled = False
         fr.Enabled = True

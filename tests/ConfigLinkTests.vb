@@ -18,6 +18,7 @@ Public Class ConfigLinkTests
                         Assert.Equal(4321, CInt(IndataConfig(200)))
                         Assert.Equal(77, CInt(IndataConfig(446)))
                         Assert.Equal(IndataConfig(200), ModConfig(200))
+                        Assert.Equal("ALC708", Main.ToolStripTextBox4.Text)
                     End Sub)
     End Sub
 

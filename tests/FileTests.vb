@@ -3,11 +3,19 @@ Public Class FileTests
     <Fact>
     Public Sub NewConfigReloadsTheModelDefaults()
         Harness.Run(Sub()
+                        Dim file As String = IO.Path.Combine(Folder, "before-new.hgm")
+                        Main.ALC704MenuItem.PerformClick()
+                        Main.SaveConfigFile(file)
                         IndataConfig(3) = CUShort(IndataConfig(3) + 5)
                         Main.ALC708MenuItem1.PerformClick()
                         Assert.Equal("ALC708", InitValue(0))
                         Assert.Equal(InitConfig(3), IndataConfig(3))
                         Assert.Equal(10, Main.TreeView1.Nodes(0).Nodes.Count)
+                        Assert.True(Main.ALC708MenuItem.Checked)
+                        ' A new config has no file: Save asks for a name, here cancelled.
+                        Answer = DialogResult.Cancel
+                        Main.SaveToolStripMenuItem.PerformClick()
+                        Assert.Equal("ALC704", IO.File.ReadAllLines(file)(0))
                     End Sub)
     End Sub
 
@@ -28,13 +36,17 @@ Public Class FileTests
     Public Sub SavedConfigOpensAgainUnchanged()
         Harness.Run(Sub()
                         Dim file As String = IO.Path.Combine(Folder, "roundtrip.hgm")
-                        Main.ALC708MenuItem.PerformClick()
+                        Main.ALC708MenuItem1.PerformClick()
                         IndataConfig(100) = 4242
                         Main.SaveConfigFile(file)
                         Assert.Contains(Info(info_Text.文件保存成功), Messages)
                         Dim saved() As UInt16 = CType(IndataConfig.Clone(), UInt16())
                         IndataConfig(100) = 1
                         Main.ALC704MenuItem.PerformClick()
+                        ' The timer page open under the root node must not write its values over the file's.
+                        Dim page As Frm_GSM = CType(Harness.Open(Main.TreeView1.Nodes(0).Nodes(7)), Frm_GSM)
+                        page.DateTimePicker33.Value = New Date(2013, 9, 8, 20, 30, 0)
+                        Main.TreeView1.SelectedNode = Main.TreeView1.Nodes(0)
                         Main.OpenConfig(file)
                         Assert.Equal("ALC708", InitValue(0))
                         Assert.Equal(saved, IndataConfig)

@@ -4,7 +4,9 @@ Public Class LanguageTests
     Public Sub LanguageMenuSwitchesEveryTextAndIsKept()
         Harness.Run(Sub()
                         Dim page As Form = Harness.Open(Main.TreeView1.Nodes(1).Nodes(0))
+                        Main.Text = "ALC708  a.hgm"
                         Main.英文ToolStripMenuItem.PerformClick()
+                        Assert.StartsWith("ALC708  a.hgm", Main.Text)
                         Assert.Equal("&File", Main.FileMenu.Text)
                         Assert.Equal("Edit Config", Main.TreeView1.Nodes(0).Text)
                         Assert.Equal("Readings", CType(page, Frm_ALC700_Data).GroupBox2.Text)
