@@ -444,6 +444,15 @@ Partial Public Class FrmMain
         英文ToolStripMenuItem.Checked = InitValue(1) = 1
     End Sub
 
+    ''' <summary>
+    ''' Disposes the password dialogs while the program still runs: under Mono a message box they
+    ''' own, finalized after them at exit, ends the process with an unhandled exception.
+    ''' </summary>
+    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        InPW.Dispose()
+        OperateSet.Dispose()
+    End Sub
+
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
         TmrMain.Enabled = False
         ALC700_Main()

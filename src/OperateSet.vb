@@ -40,6 +40,7 @@ Public Class OperateSet
         Cancel_Button.Text = IIf(InitValue(1) = 0, "取消", "Cancel")
         TextBox1.Text = ""
         TextBox2.Text = ""
+        TextBox1.Focus()
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
