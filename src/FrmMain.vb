@@ -21,6 +21,9 @@ Partial Public Class FrmMain
 
     Public Sub TreeLanguage()
 
+        ' Mono's Clear selects the next root when it removes the selected one, which opens its
+        ' page; with no node selected it selects none.
+        TreeView1.SelectedNode = Nothing
         ' Only language 0 (Chinese) and 1 (English) build the tree; the tag code below assumes one
         ' of them ran.
         If InitValue(1) = 0 Then
@@ -586,8 +589,7 @@ Partial Public Class FrmMain
         InitValue(0) = Lines(0)
         Text = InitValue(0) & "  " & IO.Path.GetFileName(FileName)
         CheckMenus()
-        ' The rebuilt tree may close the open page, which writes its values back: take the
-        ' file's words after that, then reload the page that is open.
+        ' Take the file's words, then reload the page that is open.
         TreeLanguage()
         TreeView1.Nodes(0).Expand()
         Words.CopyTo(IndataConfig, 0)

@@ -172,10 +172,11 @@ Public Class Frm_Calibrate_DateTime
 
     ''' <summary>
     ''' Takes the typed number into Value, within Minimum..Maximum, before a Set button reads it:
-    ''' Mono's NumericUpDown keeps the old Value for every other typed entry.
+    ''' Mono's NumericUpDown keeps the old Value for every other typed entry. An emptied box keeps
+    ''' its Value, as on Windows.
     ''' </summary>
     Private Sub NumericUpDown_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumericUpDown1.Validating, NumericUpDown4.Validating, NumericUpDown5.Validating, NumericUpDown6.Validating
         Dim Box As NumericUpDown = sender
-        Box.Value = Math.Min(Math.Max(CDec(Val(Box.Text)), Box.Minimum), Box.Maximum)
+        If Box.Text <> "" Then Box.Value = Math.Min(Math.Max(CDec(Val(Box.Text)), Box.Minimum), Box.Maximum)
     End Sub
 End Class

@@ -105,6 +105,7 @@ Public Class Frm_GSM
 
             ' Any nonzero register value checks the box.
             CheckBox2.Checked = IndataConfig(205)
+            Panel2.Enabled = CheckBox2.Checked
             ReadValue(TextBox1, 226, 4)
             ReadValue(TextBox2, 230, 4)
             ReadValue(TextBox3, 234, 4)

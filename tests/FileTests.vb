@@ -38,6 +38,8 @@ Public Class FileTests
                         Dim file As String = IO.Path.Combine(Folder, "roundtrip.hgm")
                         Main.ALC708MenuItem1.PerformClick()
                         IndataConfig(100) = 4242
+                        ' The timer page, reloaded below, clears the day when no timer mode is set.
+                        IndataConfig(201) = 0
                         Main.SaveConfigFile(file)
                         Assert.Contains(Info(info_Text.文件保存成功), Messages)
                         Dim saved() As UInt16 = CType(IndataConfig.Clone(), UInt16())
@@ -51,6 +53,8 @@ Public Class FileTests
                         Assert.Equal("ALC708", InitValue(0))
                         Assert.Equal(saved, IndataConfig)
                         Assert.True(Main.ALC708MenuItem.Checked)
+                        ' The tree rebuilt under the selected root opens no other page.
+                        Assert.Same(page, Main.fr)
                     End Sub)
     End Sub
 

@@ -40,6 +40,10 @@ Public Class PageTests
                         Main.SaveConfigFile(IO.Path.Combine(Folder, "gsm.hgm"))
                         Assert.Equal(&H72D, CInt(IndataConfig(202)))
                         Assert.Equal(&HB861, CInt(IndataConfig(226)))
+                        page.CheckBox2.Checked = True
+                        Main.英文ToolStripMenuItem.PerformClick()
+                        Main.中文ToolStripMenuItem.PerformClick()
+                        Assert.True(page.Panel2.Enabled)
                     End Sub)
     End Sub
 
@@ -86,13 +90,14 @@ Public Class PageTests
                         page.TimeSet_Command.PerformClick()
                         Steps(1)
                         Assert.Equal(New UInt16() {27, 3, 4, 5, 6, 7}, USB_HID.Registers.Skip(&HA).Take(6).ToArray())
-                        For Each typed As Integer In {7, 8}
+                        ' An emptied box keeps the number before it.
+                        For Each typed As String In {"7", "8", ""}
                             page.NumericUpDown1.Focus()
                             page.NumericUpDown1.Text = typed
                             page.RunNumSet_Command.Focus()
                             page.RunNumSet_Command.PerformClick()
                             Steps(1)
-                            Assert.Equal(typed, CInt(USB_HID.Registers(&H2DB)))
+                            Assert.Equal(If(typed = "", 8, CInt(typed)), CInt(USB_HID.Registers(&H2DB)))
                         Next
                     End Sub)
     End Sub
