@@ -44,9 +44,13 @@ Module USB_HID
         Return True
     End Function
 
+    ''' <summary>The event counter is 734 in the 447-word layout (register 68 above 12), else 630.</summary>
+    Private Function EventCounter() As Integer
+        Return If(Registers(68) > 12, 734, 630)
+    End Function
+
     Private Sub SetEventCount()
-        Registers(734) = CUShort(Events.Count)
-        Registers(630) = CUShort(Events.Count)
+        Registers(EventCounter()) = CUShort(Events.Count)
     End Sub
 
     ''' <summary>Takes one request frame; returns 0 when no device answers or the frame is bad.</summary>
@@ -83,8 +87,8 @@ Module USB_HID
                 Registers(Start) = CUShort(Num)
                 ' A clock setting written to 10..15 becomes the controller's clock, read at 49..54.
                 If Start >= 10 And Start <= 15 Then Registers(Start + 39) = CUShort(Num)
-                ' Writing 0 to the event counter (734, or 630 in the short layout) empties the records.
-                If (Start = 734 Or Start = 630) And Num = 0 Then Events.Clear()
+                ' Writing 0 to the event counter empties the records.
+                If Start = EventCounter() And Num = 0 Then Events.Clear()
                 SetEventCount()
                 For i As Integer = 2 To 5
                     Body.Add(Buf(i))
