@@ -248,7 +248,7 @@ WriteConfig1:
                         FrmMain.Text = IIf(InitValue(1) = 0, "型号检测中", "Type is checking ") & "  V" & Application.ProductVersion
                     End If
                 End If
-                If ContorlType <> 704 Or ContorlType <> 708 Then
+                If ContorlType <> 704 And ContorlType <> 708 Then
                     Exit Sub
                 End If
 
@@ -507,11 +507,11 @@ WriteConfig1:
         Dim xuhao As Byte
 
         If RealTimeData(68) > 12 Then
-            If Not ReadWriteData(ModAddr, 3, 734, 1, 0) Then
+            If Not ReadWriteData(ModAddr, 3, 734, 2, 0) Then
                 Return False
             End If
         Else
-            If Not ReadWriteData(ModAddr, 3, 630, 1, 0) Then
+            If Not ReadWriteData(ModAddr, 3, 630, 2, 0) Then
                 Return False
             End If
         End If
@@ -519,7 +519,7 @@ WriteConfig1:
         FrmMain.ToolStripProgressBar1.Visible = True
         ' The low byte of the first word is the number of stored records.
         AddrTmp = InData(0) Mod 256
-        EventLogCount = InData(1) / 256
+        EventLogCount = InData(1) \ 256
         ' No records gives a 1 x 1 empty table and returns True without refreshing the event form.
         If AddrTmp = 0 Then
             ReDim EventLog(0, 0)

@@ -118,7 +118,7 @@ Wr_Init:
                 Com_Num = ByteNum - 6
                 Num_Poistion = 3
             ElseIf FunNum = 1 Then
-                ByteNum = (DataNum_I / 8 + 5) + IIf((DataNum_I Mod 8) <> 0, 1, 0)
+                ByteNum = (DataNum_I \ 8 + 5) + IIf((DataNum_I Mod 8) <> 0, 1, 0)
                 Com_Num = ByteNum - 5
                 Num_Poistion = 3
             ElseIf FunNum = 12 Then
@@ -214,7 +214,7 @@ Wr_Init:
 
             ReadWriteData = True
         End If
-        If DataLeng > MaxDataNum And FunNum <> 1 And FunNum <> 5 And FunNum <> 6 Then
+        If ReadWriteData = True And DataLeng > MaxDataNum And FunNum <> 1 And FunNum <> 5 And FunNum <> 6 Then
             I_Num += MaxDataNum '每个数据为2个字节
             DataLeng -= MaxDataNum
             ByteNum = 0
@@ -234,6 +234,9 @@ Err999:
         Com_Hold = False
         Exit Function
 Err1000:
+        ' A serial read that times out throws; it is retried as a reply with a bad CRC is.
+        Init_Num -= 1
+        If Init_Num > 0 Then Resume Wr_Init
         GoTo Err999
     End Function
 
@@ -337,7 +340,7 @@ Wr_Init:
         If TmpBuf(ByteNum - 2) = CRCL And TmpBuf(ByteNum - 1) = CRCH Then
             ReadWriteData_SUN = True
         End If
-        If DataLeng > MaxDataNum And FunNum = 7 Then
+        If ReadWriteData_SUN = True And DataLeng > MaxDataNum And FunNum = 7 Then
             I_Num += MaxDataNum '每个数据为2个字节
             DataLeng -= MaxDataNum
             ByteNum = 0
@@ -357,6 +360,9 @@ Err999:
         Com_Hold = False
         Exit Function
 Err1000:
+        ' A serial read that times out throws; it is retried as a reply with a bad CRC is.
+        Init_Num -= 1
+        If Init_Num > 0 Then Resume Wr_Init
         GoTo Err999
     End Function
 
@@ -598,9 +604,9 @@ Err1000:
                         Case 20
                             EventLogName = Get_Str_Name(293, 1) & " open shutdown"
                         Case 21
-                            EventLogName = Get_Str_Name(293, 1) & " low shutdown"
-                        Case 22
                             EventLogName = Get_Str_Name(293, 1) & " high shutdown"
+                        Case 22
+                            EventLogName = Get_Str_Name(293, 1) & " low shutdown"
                         Case Else
                             EventLogName = " "
                     End Select
@@ -1051,6 +1057,9 @@ Err1000:
             End If
 
         Next
+        If Len(Err_str) > 0 And Display_Bool = True Then
+            MsgBox(" <" & Err_str & ">" & Info(ParaSet.info_Text.字符不存在_请选用其它字符), MsgBoxStyle.Information)
+        End If
     End Function
 
     '将传感器数据转换为显示用的字符串

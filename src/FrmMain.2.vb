@@ -43,9 +43,8 @@ Partial Public Class FrmMain
 			' Parameters 0 to 446 inclusive, 447 lines in all, are converted.
 			Do While i <= 446
 				
-				' Only values strictly above 32768 go through Cint16. A value of exactly 32768 is
-				' printed unchanged.
-				If IndataConfig(i) > 32768 Then
+				' Values from 32768 up go through Cint16 and print as negative numbers.
+				If IndataConfig(i) >= 32768 Then
 					txt = GetName(i) & "=" & Cint16(IndataConfig(i))
 				Else
 					txt = GetName(i) & "=" & IndataConfig(i)
@@ -184,7 +183,7 @@ Partial Public Class FrmMain
                                 Case 2
                                     txt = GetName(i) & "=" + Percentage_E(IndataConfig(i))
 								Case Else
-                                    txt = GetName(i) & "=" + Pressure_E(0) '默认情况】
+                                    txt = GetName(i) & "=" + Temperature_E(0) '默认情况】
 							End Select
 						End If
 					Case 203, 238, 273, 308
@@ -208,7 +207,7 @@ Partial Public Class FrmMain
                                 Case 1
                                     txt = GetName(i) & "=" + Percentage_E(IndataConfig(i))
                                 Case Else
-                                    txt = GetName(i) & "=" + Pressure_E(0) '默认情况】
+                                    txt = GetName(i) & "=" + Temperature_E(0) '默认情况】
                             End Select
                         End If
 					Case 549, 584, 619, 654, 689, 724, 759, 794, 829, 864, 899, 934, 969, 1004, 1039, 1074, 1429, 1464, 1499, 1534, 1569, 1604, 1639, 1674, 1709, 1744, 1779, 1814, 1849, 1884, 1919, 1954

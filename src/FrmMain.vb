@@ -270,8 +270,8 @@ Partial Public Class FrmMain
             Else
 
                 VerStr = VerCur
-                VerName = VerStr.Replace(".", "")
-                If Microsoft.VisualBasic.Len(Vercon) > 0 Then VerNum = Vercon.Substring(1, Microsoft.VisualBasic.Len(Vercon) - 1).Replace(".", "")
+                VerName = VerStr
+                If Microsoft.VisualBasic.Len(Vercon) > 0 Then VerNum = Vercon.Substring(1, Microsoft.VisualBasic.Len(Vercon) - 1)
 
                 ' An empty result means no matching download link was found on the page.
                 If Microsoft.VisualBasic.Len(Vercon) = 0 Then
@@ -284,7 +284,7 @@ Partial Public Class FrmMain
                         "and please inform vendors to add!")
                     End If
 
-                ElseIf VerName < VerNum Then
+                ElseIf New Version(VerName) < New Version(VerNum) Then
                     If InitValue(1) = 0 Then
                         Result = MsgBox("当前版本:V" + VerCur + Chr(13) + Chr(10) + _
                         "最新版本:" + Vercon + Chr(13) + Chr(10) + _
@@ -369,6 +369,7 @@ Partial Public Class FrmMain
             NetErr = False
             Return linebuf
         Catch ex As Exception
+            If Myres IsNot Nothing Then Myres.Close()
             NetErr = True
             Return linebuf
         End Try

@@ -105,12 +105,13 @@ Public Class Frm_Calibrate_DateTime
 
 
         ReDim JZDataBuf(5)
-        JZDataBuf(0) = CInt(Val(Now.Year.ToString.Substring(2)))
-        JZDataBuf(1) = CInt(Now.Month)
-        JZDataBuf(2) = CInt(Now.Day)
-        JZDataBuf(3) = CInt(Now.Hour)
-        JZDataBuf(4) = CInt(Now.Minute)
-        JZDataBuf(5) = CInt(Now.Second)
+        Dim PcTime As Date = Now
+        JZDataBuf(0) = CInt(Val(PcTime.Year.ToString.Substring(2)))
+        JZDataBuf(1) = CInt(PcTime.Month)
+        JZDataBuf(2) = CInt(PcTime.Day)
+        JZDataBuf(3) = CInt(PcTime.Hour)
+        JZDataBuf(4) = CInt(PcTime.Minute)
+        JZDataBuf(5) = CInt(PcTime.Second)
 
         PC_Time_Flag = True
         ComCmd.WriteJZData = &HA

@@ -450,7 +450,7 @@ Module Initial_Value
             GetName(i + 395) = "蓄电池组欠压开机模式"
             GetName(i + 396) = "蓄电池组欠压开机阈值"
             GetName(i + 397) = "蓄电池组正常停机阈值"
-            GetName(i + 399) = "模块上电模式"
+            GetName(i + 398) = "模块上电模式"
             Dim q As Integer
             ' q runs from 4 to 51, which covers indices 399 to 446, the top of the array.
             For q = 4 To 51
@@ -558,7 +558,7 @@ Module Initial_Value
             GetName(i + 179) = "Gen Voltage On Load(V)"
             GetName(i + 180) = "Over Voltage Warn Return(V)"
             GetName(i + 181) = "Gen Frequency On Load(Hz)"
-            GetName(i + 182) = "Under Frequency Warn Return(Hz)"""
+            GetName(i + 182) = "Over Frequency Warn Return(Hz)"
             GetName(i + 183) = "Current Transform"
             GetName(i + 184) = "Gen Rated Current"
             GetName(i + 185) = "Over Current Multiply"
@@ -645,10 +645,10 @@ Module Initial_Value
             GetName(i + 392) = "Battery Low Voltage Start Mode"
             GetName(i + 393) = "Battery Low Voltage SetVal"
             GetName(i + 394) = "Run Time"
-            GetName(i + 395) = "电池欠压开机模式"
-            GetName(i + 396) = "电池欠压开机阈值"
-            GetName(i + 397) = "电池欠压开机时间"
-            GetName(i + 399) = "电池欠压开机时间"
+            GetName(i + 395) = "Battery Bank Low Voltage Start Mode"
+            GetName(i + 396) = "Battery Bank Low Voltage Start SetVal"
+            GetName(i + 397) = "Battery Bank Normal Stop SetVal"
+            GetName(i + 398) = "Module Power On Mode"
             Dim q As Integer
             For q = 4 To 51
                 GetName(i + 395 + q) = "Reserved"

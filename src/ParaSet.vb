@@ -322,7 +322,7 @@ Module ParaSet
     ''' <summary>
     ''' 7 states, 0 to 6, matching ATSState_C position for position.
     ''' </summary>
-    Public ATSState_E() As String = New String() {"Close Load", "Wait Load Close", "Load Breaker Closed", "Fail To Close", "Wait Load Open", _
+    Public ATSState_E() As String = New String() {"Load Disconnected", "Wait Load Close", "Load Breaker Closed", "Fail To Close", "Wait Load Open", _
                                                 "Load Breaker Opend", "Fail To Open"}
     '按键输出口功能定义口
     Public Key_Output_C() As String = New String() {"0 不使用", "1 起动按键", "2 停机按键", "3 复位按键", "4 消音按键", _

@@ -79,11 +79,18 @@ Public Class FileTests
         Harness.Run(Sub()
                         Main.ALC708MenuItem1.PerformClick()
                         Messages.Clear()
+                        InitValue(1) = 1
                         Main.打印PToolStripMenuItem.PerformClick()
                         Assert.Empty(Messages)
                         Dim lines() As String = IO.File.ReadAllLines(IO.Path.Combine(Application.StartupPath, "PrintConfigTemp.hgm"))
                         Assert.EndsWith("=ALC708", lines(0))
                         Assert.Equal(448, lines.Length)
+                        ' Line i + 1 lists setting i.
+                        Assert.StartsWith("Battery Bank Normal Stop SetVal=", lines(398))
+                        Assert.StartsWith("Module Power On Mode=", lines(399))
+                        InitValue(1) = 0
+                        Fun_Name_init()
+                        Assert.Equal("模块上电模式", GetName(398))
                     End Sub)
     End Sub
 End Class

@@ -29,6 +29,17 @@ Public Class LanguageTests
                         Dim url As String = "http://127.0.0.1:18765/ziliao.html"
                         Assert.Equal("V9.9.9", Main.GetPage(Serve(url, "<p>下载中心</p>" & vbLf & "<a href=""soft/shuomingshu/ALC700V9.9.9.rar"">ALC700</a>")))
                         Assert.Equal("", Main.GetPage(Serve(url, "<p>暂无下载</p>")))
+                        ' The menu asks the vendor host, here through a proxy on this machine. A two-digit minor
+                        ' version is newer, though its text sorts before the running one's.
+                        Dim current As Version = Reflection.Assembly.GetEntryAssembly().GetName().Version
+                        Dim newer As String = "V" & current.Major & "." & (current.Minor + 10)
+                        Serve("http://*:18765/ziliao.html", "<a href=""soft/shuomingshu/ALC700" & newer & ".rar"">ALC700</a>")
+                        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+                        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", 18765)
+                        Answer = DialogResult.Cancel
+                        Main.在线更新ToolStripMenuItem.PerformClick()
+                        Net.WebRequest.DefaultWebProxy = proxy
+                        Assert.Contains(newer, Messages.Single())
                     End Sub)
     End Sub
 

@@ -74,6 +74,21 @@ Public Class PageTests
                         Steps(1)
                         Assert.Equal({Info(info_Text.读历史记录成功)}, Messages.ToArray())
                         Assert.Equal(0, page.DataGridView1.Rows.Count)
+                        ' A full ring of 99 records, the newest at position 40 (high byte of word 735).
+                        For record As Integer = 1 To 99
+                            USB_HID.Events.Add(New Byte() {21}.Concat(Text.Encoding.ASCII.GetBytes("2612100000" & record.ToString("00"))).ToArray())
+                        Next
+                        USB_HID.Registers(734) = 99
+                        USB_HID.Registers(735) = 40 * 256
+                        InitValue(1) = 1
+                        page.Read_Button.PerformClick()
+                        Steps(1)
+                        InitValue(1) = 0
+                        USB_HID.Events.Clear()
+                        Assert.Equal(99, page.DataGridView1.Rows.Count)
+                        Assert.Equal("00:00:40", page.DataGridView1.Rows(0).Cells(3).Value)
+                        Assert.Equal("00:00:41", page.DataGridView1.Rows(98).Cells(3).Value)
+                        Assert.EndsWith(" high shutdown", CStr(page.DataGridView1.Rows(0).Cells(1).Value))
                     End Sub)
     End Sub
 
