@@ -33,9 +33,9 @@ Public Class LanguageTests
                         ' version is newer, though its text sorts before the running one's.
                         Dim current As Version = Reflection.Assembly.GetEntryAssembly().GetName().Version
                         Dim newer As String = "V" & current.Major & "." & (current.Minor + 10)
-                        Serve("http://*:18765/ziliao.html", "<a href=""soft/shuomingshu/ALC700" & newer & ".rar"">ALC700</a>")
+                        Serve("http://*:18766/ziliao.html", "<a href=""soft/shuomingshu/ALC700" & newer & ".rar"">ALC700</a>")
                         Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
-                        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", 18765)
+                        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", 18766)
                         Answer = DialogResult.Cancel
                         Main.在线更新ToolStripMenuItem.PerformClick()
                         Net.WebRequest.DefaultWebProxy = proxy
