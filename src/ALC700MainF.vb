@@ -33,8 +33,6 @@ Module ALC700MainF
     ''' ModConfig.
     ''' </summary>
     Public Function ReadConfig() As Boolean
-        Dim cycles As Boolean = False
-
         If Com_Hold Then Exit Function
 
         ReadWriteFlag = 1
@@ -45,8 +43,7 @@ Module ALC700MainF
         Else
             InData.CopyTo(ModConfig, 0)
         End If
-        cycles = True
-        Return cycles
+        Return True
     End Function
     Private Sub Config_string_addr_init()
 
@@ -501,10 +498,7 @@ WriteConfig1:
         Dim EventType As Byte
         Dim EventName As String
         Dim Temp0 As Short
-        Dim a, EventLogCount, AddrTmp, c As Byte
-        Dim d() As String
-        Dim v As Byte
-        Dim xuhao As Byte
+        Dim a, EventLogCount, AddrTmp As Byte
 
         If RealTimeData(68) > 12 Then
             If Not ReadWriteData(ModAddr, 3, 734, 2, 0) Then

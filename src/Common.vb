@@ -73,15 +73,13 @@ err1:
     End Function
 
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal DataLeng As UInt16, Optional ByVal ByteNum As UInt16 = 0) As Boolean
-        Dim i As UInt16, j As UInt16, k As UInt16, Err_Num As UInt16
+        Dim i As UInt16, Err_Num As UInt16
         Dim TmpBuf() As Byte
-        Dim CrcNum As UInt16
         Dim DataNum_I As UInt16, MaxDataNum As UInt16
         Dim I_Num As UInt16 = 0
         Dim Com_Num As UInt16 = 0
         Dim Init_Num As Byte = 3
         Dim Num_Poistion As Byte = 3
-        Dim Num_Less1 As UInt16 = 0
         If Com_Hold = True Then Exit Function
         On Error GoTo Err1000
 Read_Continue:
@@ -133,10 +131,10 @@ Wr_Init:
         ReDim TmpBuf(7)
         TmpBuf(0) = Addr
         TmpBuf(1) = FunNum
-        TmpBuf(2) = CType(StartAddr + I_Num, UInt16) >> 8
-        TmpBuf(3) = CType(StartAddr + I_Num, UInt16) And 255
-        TmpBuf(4) = CType(DataNum_I, UInt16) >> 8
-        TmpBuf(5) = CType(DataNum_I, UInt16) And 255
+        TmpBuf(2) = (StartAddr + I_Num) >> 8
+        TmpBuf(3) = (StartAddr + I_Num) And 255
+        TmpBuf(4) = DataNum_I >> 8
+        TmpBuf(5) = DataNum_I And 255
         CRCH = 255
         CRCL = 255
         Calc_CRC(TmpBuf(0))
@@ -199,7 +197,7 @@ Wr_Init:
             If FunNum = 1 Then
                 For i = 0 To Com_Num - 1 Step 2
                     InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Poistion + 1)
-                    InData(Err_Num + i \ 2 + I_Num) = CType(InData(Err_Num + i \ 2 + I_Num) << 8, UInt16) + TmpBuf(i + Num_Poistion)
+                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Poistion)
                 Next i
             ElseIf FunNum = 12 Then
                 For i = 0 To Com_Num - 1
@@ -208,7 +206,7 @@ Wr_Init:
             Else
                 For i = 0 To Com_Num - 1 Step 2
                     InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Poistion)
-                    InData(Err_Num + i \ 2 + I_Num) = CType(InData(Err_Num + i \ 2 + I_Num) << 8, UInt16) + TmpBuf(i + Num_Poistion + 1)
+                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Poistion + 1)
                 Next i
             End If
 
@@ -242,15 +240,13 @@ Err1000:
 
 
     Public Function ReadWriteData_SUN(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal Data() As UInt16, Optional ByVal DataLeng As UInt16 = 0, Optional ByVal ByteNum As UInt16 = 0) As Boolean
-        Dim i As UInt16, j As UInt16, k As UInt16, Err_Num As UInt16
+        Dim i As UInt16
         Dim TmpBuf() As Byte
-        Dim CrcNum As UInt16
         Dim DataNum_I As UInt16, MaxDataNum As UInt16
         Dim I_Num As UInt16 = 0
         Dim Com_Num As UInt16 = 0
         Dim Init_Num As Byte = 3
         Dim Num_Poistion As Byte = 3
-        Dim Num_Less1 As UInt16 = 0
         On Error GoTo Err1000
 Write_Continue:
         Com_Hold = True
@@ -286,13 +282,13 @@ Wr_Init:
         ReDim TmpBuf(7 + DataNum_I * 2)
         TmpBuf(0) = Addr
         TmpBuf(1) = FunNum
-        TmpBuf(2) = CType(StartAddr + I_Num, UInt16) >> 8
-        TmpBuf(3) = CType(StartAddr + I_Num, UInt16) And 255
-        TmpBuf(4) = CType(DataNum_I, UInt16) >> 8
-        TmpBuf(5) = CType(DataNum_I, UInt16) And 255
+        TmpBuf(2) = (StartAddr + I_Num) >> 8
+        TmpBuf(3) = (StartAddr + I_Num) And 255
+        TmpBuf(4) = DataNum_I >> 8
+        TmpBuf(5) = DataNum_I And 255
         For i = 0 To DataNum_I - 1
-            TmpBuf(6 + i * 2) = CType(Data(i + I_Num), UInt16) >> 8
-            TmpBuf(7 + i * 2) = CType(Data(i + I_Num), UInt16) And 255
+            TmpBuf(6 + i * 2) = Data(i + I_Num) >> 8
+            TmpBuf(7 + i * 2) = Data(i + I_Num) And 255
         Next i
         CRCH = 255
         CRCL = 255
@@ -336,7 +332,6 @@ Wr_Init:
             Calc_CRC(TmpBuf(i))
             Application.DoEvents()
         Next
-        Err_Num = 0
         If TmpBuf(ByteNum - 2) = CRCL And TmpBuf(ByteNum - 1) = CRCH Then
             ReadWriteData_SUN = True
         End If
@@ -504,7 +499,6 @@ Err1000:
     End Function
 
     Public Function EventLogName(ByVal num As Byte, ByVal Num1 As Byte) As String
-        Dim L As Byte
         EventLogName = ""
         Select Case num
             Case 1
@@ -657,10 +651,7 @@ Err1000:
         Dim FilePath As String
         Dim L As Short
         Dim okOrNo As Boolean
-        Dim I As Short = 0
         Dim noval As Boolean = False
-        Dim strArray(12) As String
-        Dim JishuStr As String
         Try
             FilePath = Application.StartupPath & "\fonts.h"
             L = FreeFile
@@ -721,9 +712,6 @@ Err1000:
 
     Public Function DisTime(ByVal Sec As UInt32, Optional ByVal multiple As Decimal = 1) As String
         Dim s As Decimal
-        Dim Dateout As String
-        Dim minute As Integer, ss As Integer, H As Integer, R As Integer
-        Dim intS As Object
         s = Sec * multiple
         If s < 60 Then
             Return s & "s"
@@ -831,7 +819,6 @@ Err1000:
 
     Public Sub SaveConfig()
         Dim i As Byte
-        Dim tmpStr As String = ""
         Dim FilePath As String
         Dim L As Integer
         FilePath = Application.StartupPath & "\Init.ini"
@@ -929,7 +916,6 @@ Err1000:
         Dim i As UInt16
         Dim Tmp_Sstr As String = ""
         Dim k As Integer
-        Dim L As UInt16
         Dim TmpStr1 As UInt16 = &H1FF
         Dim TmpStr2 As UInt16 = &H1FF
         Dim TmpStr3 As UInt16 = &H1FF
@@ -1041,7 +1027,6 @@ Err1000:
         Str = "0123456789+"
         Dim i As Integer
         Dim Tmp_Sstr As String = ""
-        Dim Tmp1_Sstr As String = ""
         Dim Err_str As String = ""
         Str_Tel = ""
         For i = 1 To Len(Name_Costom)
@@ -1080,7 +1065,7 @@ Err1000:
                 ElseIf Data_Num = 32766 Then
                     Get_Sensor_DisData = "####kPa,####Bar,####Psi"
                 Else
-                    Get_Sensor_DisData = CType(Data_Num, UInt32) & "kPa,"
+                    Get_Sensor_DisData = Data_Num & "kPa,"
                     Get_Sensor_DisData &= Format(Data_Num / 100, "0.00") & "Bar,"
                     Get_Sensor_DisData &= Format(Data_Num * 0.145, "0.00") & "Psi"
                 End If
@@ -1090,7 +1075,7 @@ Err1000:
                 ElseIf Data_Num = 32766 Then
                     Get_Sensor_DisData = "####%"
                 Else
-                    Get_Sensor_DisData = CType(Data_Num, UInt32) & "%"
+                    Get_Sensor_DisData = Data_Num & "%"
                 End If
             Case 5
                 If Data_Num = 32767 Then

@@ -10,14 +10,12 @@ Partial Public Class FrmMain
 	''' </summary>
 	Private Sub printButton_Click()
 		Dim ff As Integer 'ff标识符，打开文件时用
-		Dim ss As Exception
 		Dim txt As String = ""
-		Dim i, iii As Integer
+		Dim i As Integer
 		' Holds 1851 slots, indexes 0 to 1850. Slots never filled stay Nothing and are skipped
 		' when writing.
 		Dim ItemsTxt(1850) As String
 		i = 0
-		iii = 0
 		Try
 			' FreeFile returns a file number not already in use. The same number is closed in both
 			' the success and failure paths.
@@ -336,10 +334,8 @@ Partial Public Class FrmMain
 				Catch ex As IndexOutOfRangeException
 					' A value beyond its name table keeps the plain "name=value" text built above.
 				End Try
-                ' One entry is stored per pass, so iii always equals i in this loop.
-                ItemsTxt(iii) = txt
+                ItemsTxt(i) = txt
                 i = i + 1
-                iii = iii + 1
             Loop
 			End If
 			' The whole array is scanned and empty slots are skipped. Only the entries filled in
@@ -359,7 +355,7 @@ Partial Public Class FrmMain
 			' The file is closed here on success and in the Catch on failure, so the handle is
 			' always released before printing starts.
 			FileClose(ff)
-		Catch ss
+		Catch ex As Exception
 			FileClose(ff)
 			MsgBox(Common.Info(Info_Text.打印发生错误))
 			Return

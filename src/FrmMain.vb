@@ -256,7 +256,7 @@ Partial Public Class FrmMain
 
 
     Private Sub 在线更新ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 在线更新ToolStripMenuItem.Click
-        Dim VerCur As String = My.Application.Info.Version.ToString, VerStr As String, VerName As String, Vercon As String, VerNum As String
+        Dim VerCur As String = My.Application.Info.Version.ToString, Vercon As String, VerNum As String
         Dim Result As MsgBoxResult
         If My.Computer.Network.IsAvailable = True Then
 
@@ -269,8 +269,6 @@ Partial Public Class FrmMain
 
             Else
 
-                VerStr = VerCur
-                VerName = VerStr
                 If Microsoft.VisualBasic.Len(Vercon) > 0 Then VerNum = Vercon.Substring(1, Microsoft.VisualBasic.Len(Vercon) - 1)
 
                 ' An empty result means no matching download link was found on the page.
@@ -284,7 +282,7 @@ Partial Public Class FrmMain
                         "and please inform vendors to add!")
                     End If
 
-                ElseIf New Version(VerName) < New Version(VerNum) Then
+                ElseIf New Version(VerCur) < New Version(VerNum) Then
                     If InitValue(1) = 0 Then
                         Result = MsgBox("当前版本:V" + VerCur + Chr(13) + Chr(10) + _
                         "最新版本:" + Vercon + Chr(13) + Chr(10) + _
@@ -325,12 +323,10 @@ Partial Public Class FrmMain
 
 
     Public Function GetPage(ByVal WebUrl As String) As String
-        Dim NResult As String = WebUrl
         Dim r As HttpWebRequest
-        Dim txtReture As String = ""
         Dim Myres As HttpWebResponse
         Dim sr As IO.StreamReader
-        Dim url As System.Uri = New Uri(NResult)
+        Dim url As System.Uri = New Uri(WebUrl)
 
         ' The captured part is the text between the ALC700 prefix and the closing .rar" of the
         ' link.

@@ -54,7 +54,7 @@ Public Class Frm_ALC700_Data
                     ' ActionType(xi) selects the category row, and Temparry holds the next free
                     ' slot in that row, so names keep ascending bit order within a category.
                     E_actionStr(ActionType(xi), Temparry(ActionType(xi))) = tempstr(xi)
-                    Temparry(ActionType(xi)) += CByte(1)
+                    Temparry(ActionType(xi)) += 1
                 End If
             Next xi
 
@@ -132,7 +132,7 @@ Public Class Frm_ALC700_Data
                 ' InitValue(1) = 0 selects Chinese text with an item count, and 1 selects English
                 ' without a count. Any other value leaves the previous text.
                 If InitValue(1) = 0 Then
-                    Label43.Text = "停机报警 (" & CStr(ListBox1.Items.Count) & ")"
+                    Label43.Text = "停机报警 (" & ListBox1.Items.Count & ")"
                 ElseIf InitValue(1) = 1 Then
                     Label43.Text = "Shutdown"
                 End If
@@ -154,7 +154,7 @@ Public Class Frm_ALC700_Data
                 ListBox2.Visible = False
             Else
                 If InitValue(1) = 0 Then
-                    Label44.Text = "跳闸停机" & "(" & CStr(ListBox2.Items.Count) & ")"
+                    Label44.Text = "跳闸停机" & "(" & ListBox2.Items.Count & ")"
                 ElseIf InitValue(1) = 1 Then
                     Label44.Text = "Trip Stop"
                 End If
@@ -175,7 +175,7 @@ Public Class Frm_ALC700_Data
                 ListBox3.Visible = False
             Else
                 If InitValue(1) = 0 Then
-                    Label45.Text = "分闸报警" & "(" & CStr(ListBox3.Items.Count) & ")"
+                    Label45.Text = "分闸报警" & "(" & ListBox3.Items.Count & ")"
                 ElseIf InitValue(1) = 1 Then
                     Label45.Text = "Closemains"
                 End If
@@ -196,7 +196,7 @@ Public Class Frm_ALC700_Data
                 ListBox4.Visible = False
             Else
                 If InitValue(1) = 0 Then
-                    Label46.Text = "警告" & "(" & CStr(ListBox4.Items.Count) & ")"
+                    Label46.Text = "警告" & "(" & ListBox4.Items.Count & ")"
                 ElseIf InitValue(1) = 1 Then
                     Label46.Text = "Warn"
                 End If
@@ -218,7 +218,7 @@ Public Class Frm_ALC700_Data
                 ListBox5.Visible = False
             Else
                 If InitValue(1) = 0 Then
-                    Label47.Text = "指示" & "(" & CStr(ListBox5.Items.Count) & ")"
+                    Label47.Text = "指示" & "(" & ListBox5.Items.Count & ")"
                 ElseIf InitValue(1) = 1 Then
                     Label47.Text = "Indication"
                 End If
@@ -273,7 +273,7 @@ Public Class Frm_ALC700_Data
             ElseIf RealTimeData(40) = &H7FFE Then
                 Label9.Text = "####r/min"
             Else
-                Label9.Text = CStr(RealTimeData(40)) & "r/min"
+                Label9.Text = RealTimeData(40) & "r/min"
             End If
             '   Vab
             If RealTimeData(21) = &H7FFF Then
@@ -351,14 +351,14 @@ Public Class Frm_ALC700_Data
                 ' RealTimeData(45) as seconds.
                 If i = 0 Or i = 2 Or i = 8 Or i = 9 Or i = 15 Then
                 Else
-                    Label132.Text &= " " & CStr(RealTimeData(45)) & "s"
+                    Label132.Text &= " " & RealTimeData(45) & "s"
                 End If
             ElseIf InitValue(1) = 1 Then
                 i = CByte(RealTimeData(41))
                 Label132.Text = EngState_E(i + 1)
                 If i = 0 Or i = 2 Or i = 8 Or i = 9 Or i = 15 Then
                 Else
-                    Label132.Text &= " " & CStr(RealTimeData(45)) & "s"
+                    Label132.Text &= " " & RealTimeData(45) & "s"
                 End If
             End If
             ' These lamps read BitData(5) bits 15, 14 and 13, BitData(0) bits 0 to 2, and
@@ -393,36 +393,36 @@ Public Class Frm_ALC700_Data
         Select Case name
             Case "Button17"
                 '停机
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(2)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 2
             Case "Button18"
                 'auto
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(5)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 5
             Case "Button19"
                 'manual
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(4)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 4
             Case "Button20"
                 '启动
 
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(1)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 1
             Case "Button21"
                 '报警复位
 
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(7)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 7
             Case "Button22"
                 '灯测试
 
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(8)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 8
             Case "Button23"
                 ' mute
 
-                RemoteContorlFlag = CUShort(1)
-                ComCmd.RemoteControl = CUShort(9)
+                RemoteContorlFlag = 1
+                ComCmd.RemoteControl = 9
             Case Else
         End Select
 

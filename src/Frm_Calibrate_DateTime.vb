@@ -84,11 +84,11 @@ Public Class Frm_Calibrate_DateTime
         ReDim JZDataBuf(5)
         ' The device holds a two-digit year, which is why the display prefixes "20".
         JZDataBuf(0) = CInt(Val(DateTimePicker1.Value.Year.ToString.Substring(2)))
-        JZDataBuf(1) = CInt(DateTimePicker1.Value.Month)
-        JZDataBuf(2) = CInt(DateTimePicker1.Value.Day)
-        JZDataBuf(3) = CInt(DateTimePicker2.Value.Hour)
-        JZDataBuf(4) = CInt(DateTimePicker2.Value.Minute)
-        JZDataBuf(5) = CInt(DateTimePicker2.Value.Second)
+        JZDataBuf(1) = DateTimePicker1.Value.Month
+        JZDataBuf(2) = DateTimePicker1.Value.Day
+        JZDataBuf(3) = DateTimePicker2.Value.Hour
+        JZDataBuf(4) = DateTimePicker2.Value.Minute
+        JZDataBuf(5) = DateTimePicker2.Value.Second
 
         ' The command code is set last, after JZDataBuf is filled.
         ComCmd.WriteJZData = &HA
@@ -107,11 +107,11 @@ Public Class Frm_Calibrate_DateTime
         ReDim JZDataBuf(5)
         Dim PcTime As Date = Now
         JZDataBuf(0) = CInt(Val(PcTime.Year.ToString.Substring(2)))
-        JZDataBuf(1) = CInt(PcTime.Month)
-        JZDataBuf(2) = CInt(PcTime.Day)
-        JZDataBuf(3) = CInt(PcTime.Hour)
-        JZDataBuf(4) = CInt(PcTime.Minute)
-        JZDataBuf(5) = CInt(PcTime.Second)
+        JZDataBuf(1) = PcTime.Month
+        JZDataBuf(2) = PcTime.Day
+        JZDataBuf(3) = PcTime.Hour
+        JZDataBuf(4) = PcTime.Minute
+        JZDataBuf(5) = PcTime.Second
 
         PC_Time_Flag = True
         ComCmd.WriteJZData = &HA

@@ -338,7 +338,7 @@ Friend Class Frm_Input
                     ' reverted without a message.
                     If k < 18 Then
                         Num_ycfw = k + 1
-                        MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & CStr(Num_ycfw), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
+                        MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & Num_ycfw, MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
                     End If
                     ' Tag starts as the designer string "0", so the first rejection returns to
                     ' index 0.
@@ -356,7 +356,7 @@ Friend Class Frm_Input
             If k = j Then Continue For
             If ComBox1.SelectedIndex = frm_all(j).SelectedIndex Then
                 If ComBox1.SelectedIndex > 1 Then
-                    MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & CStr(j + 1), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
+                    MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & (j + 1), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
                     ComBox1.SelectedIndex = ComBox1.Tag
                     Exit Sub
                 End If

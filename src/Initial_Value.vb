@@ -34,14 +34,14 @@ Module Initial_Value
             ' member in its enum makes Enum.GetName return Nothing, and that slot stays Nothing
             ' unless it is set below.
             For j = 0 To 15
-                GetActionName(i * 1 + j) = DirectCast([Enum].GetName(GetType(JianKong2), CType(j, Integer)), String)
-                GetActionName(i * 2 + j) = DirectCast([Enum].GetName(GetType(JianKong3), CType(j, Integer)), String)
-                GetActionName(i * 3 + j) = DirectCast([Enum].GetName(GetType(JianKong4), CType(j, Integer)), String)
-                GetActionName(i * 4 + j) = DirectCast([Enum].GetName(GetType(JianKong5), CType(j, Integer)), String)
-                GetActionName(i * 5 + j) = DirectCast([Enum].GetName(GetType(JianKong6), CType(j, Integer)), String)
-                GetActionName(i * 6 + j) = DirectCast([Enum].GetName(GetType(JianKong7), CType(j, Integer)), String)
-                GetActionName(i * 7 + j) = DirectCast([Enum].GetName(GetType(JianKong8), CType(j, Integer)), String)
-                GetActionName(i * 8 + j) = DirectCast([Enum].GetName(GetType(JianKong9), CType(j, Integer)), String)
+                GetActionName(i * 1 + j) = [Enum].GetName(GetType(JianKong2), j)
+                GetActionName(i * 2 + j) = [Enum].GetName(GetType(JianKong3), j)
+                GetActionName(i * 3 + j) = [Enum].GetName(GetType(JianKong4), j)
+                GetActionName(i * 4 + j) = [Enum].GetName(GetType(JianKong5), j)
+                GetActionName(i * 5 + j) = [Enum].GetName(GetType(JianKong6), j)
+                GetActionName(i * 6 + j) = [Enum].GetName(GetType(JianKong7), j)
+                GetActionName(i * 7 + j) = [Enum].GetName(GetType(JianKong8), j)
+                GetActionName(i * 8 + j) = [Enum].GetName(GetType(JianKong9), j)
             Next
             ' These assignments must stay after the loop, which would otherwise overwrite them
             ' with enum names. The slots match the English branch: 17 to 20, 41 to 44, 63 to 66
@@ -660,10 +660,8 @@ Module Initial_Value
     ''' i is incremented before it is returned, so InitConfig(ADD_SELF(i)) writes the slot after the
     ''' previous one. InitConfig(0) is written directly first, so the Nth call lands on index N.
     ''' Returning the old value instead would overwrite index 0 and put every default one slot low.
-    ''' The result is an Object, so using it as an array index relies on implicit conversion to
-    ''' Integer.
     ''' </summary>
-    Public Function ADD_SELF(ByRef i As Integer) As Object
+    Public Function ADD_SELF(ByRef i As Integer) As Integer
         i = i + 1
         Return i
     End Function
@@ -1224,16 +1222,16 @@ Module Initial_Value
         ' (32 to 47) get 1; &H30 to &H4F (48 to 79) get 3; &H50 to &H5B (80 to 91) get 4. Slots
         ' &H5C to &H5F (92 to 95) are not set here and keep the ReDim default of the element type.
         For i = 0 To &H1F
-            ActionType(i) = CByte(&H0)
+            ActionType(i) = 0
         Next
         For i = &H20 To &H2F
-            ActionType(i) = CByte(1)
+            ActionType(i) = 1
         Next
         For i = &H30 To &H4F
-            ActionType(i) = CByte(3)
+            ActionType(i) = 3
         Next
         For i = &H50 To &H5B
-            ActionType(i) = CByte(4)
+            ActionType(i) = 4
         Next
     End Sub
 End Module
