@@ -3,14 +3,14 @@ Module ALC700MainF
     Public Sub Works()
         ' Config arrays hold 447 words (indices 0 to 446). This is the largest layout WriteConfig
         ' can address.
-        ReDim IndataConfig(446)
-        ReDim ModConfig(446)
+        ReDim IndataConfig(ALC700_PY1 - 1)
+        ReDim ModConfig(ALC700_PY1 - 1)
         ' Nine words hold the 144 status bits read in case 3 (9 x 16 = 144).
         ReDim BitData(8)
-        ReDim RealTimeData(72)
-        ReDim JZSJData(31)
-        ReDim GetName(446)
-        ReDim InitConfig(446)
+        ReDim RealTimeData(RealData_PY1 - 1)
+        ReDim JZSJData(JZ_PY1 - 1)
+        ReDim GetName(ALC700_PY1 - 1)
+        ReDim InitConfig(ALC700_PY1 - 1)
         ReadInitValue()
         ReadWords()
         InitConfig_Init()
@@ -67,7 +67,7 @@ Module ALC700MainF
 
             ' Example: the short layout has 343 words (0 to 342), the long one 447.
             If RealTimeData(68) > 12 Then
-                target = 447
+                target = ALC700_PY1
             Else
                 target = 343
             End If
@@ -167,12 +167,12 @@ WriteConfig1:
                 End If
 
                 ContorlType = InData(0)
-                If Not ReadWriteData(ModAddr, 3, 0, 73, 0) Then
+                If Not ReadWriteData(ModAddr, 3, 0, RealData_PY1, 0) Then
                     WorkNum = 0
                     Exit Sub
                 Else
-                    ReDim RealTimeData(72)
-                    For i = 0 To 72
+                    ReDim RealTimeData(RealData_PY1 - 1)
+                    For i = 0 To RealData_PY1 - 1
                         RealTimeData(i) = InData(i)
                     Next
                 End If
@@ -196,35 +196,35 @@ WriteConfig1:
                             BitData(i) = InData(i)
                         Next
                     End If
-                    If Not ReadWriteData(ModAddr, 3, 0, 73, 0) Then
+                    If Not ReadWriteData(ModAddr, 3, 0, RealData_PY1, 0) Then
                         WorkNum = 0
                         Exit Sub
                     Else
-                        ReDim RealTimeData(72)
-                        For i = 0 To 72
+                        ReDim RealTimeData(RealData_PY1 - 1)
+                        For i = 0 To RealData_PY1 - 1
                             RealTimeData(i) = InData(i)
                         Next
                     End If
                     ' The calibration block starts at 703 for the long layout and at 599 for the
                     ' short one, 32 words either way.
                     If RealTimeData(68) > 12 Then
-                        If Not ReadWriteData(ModAddr, 3, 703, 32, 0) Then
+                        If Not ReadWriteData(ModAddr, 3, 703, JZ_PY1, 0) Then
                             WorkNum = 0
                             Exit Sub
                         Else
-                            ReDim JZSJData(31)
-                            For i = 0 To 31
+                            ReDim JZSJData(JZ_PY1 - 1)
+                            For i = 0 To JZ_PY1 - 1
                                 JZSJData(i) = InData(i)
                             Next
                         End If
                     Else
 
-                        If Not ReadWriteData(ModAddr, 3, 599, 32, 0) Then
+                        If Not ReadWriteData(ModAddr, 3, 599, JZ_PY1, 0) Then
                             WorkNum = 0
                             Exit Sub
                         Else
-                            ReDim JZSJData(31)
-                            For i = 0 To 31
+                            ReDim JZSJData(JZ_PY1 - 1)
+                            For i = 0 To JZ_PY1 - 1
                                 JZSJData(i) = InData(i)
                             Next
                         End If

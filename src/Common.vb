@@ -59,7 +59,7 @@ err1:
         If OpenCom() = False Then Exit Function
         If InitValue(0) = "ALC708" Or InitValue(0) = "ALC704" Then
             If RealTimeData(68) > 12 Then
-                If ReadWriteData(ModAddr, 3, 256, 447) = True Then
+                If ReadWriteData(ModAddr, 3, 256, ALC700_PY1) = True Then
                     If ComCmd.WConfig = False Then FrmMain.ToolStripProgressBar1.Value = 50
                     ReadModConfig = True
                 End If
@@ -183,7 +183,7 @@ Wr_Init:
         Err_Num = 0
         If TmpBuf(ByteNum - 2) = CRCL And TmpBuf(ByteNum - 1) = CRCH Then
             If ComCmd.RConfig = True Or ComCmd.RModeConfig = True Then
-                ReDim Preserve InData(446)
+                ReDim Preserve InData(ALC700_PY1 - 1)
                 Select Case StartAddr
                     Case 256
                         Err_Num = 0

@@ -39,7 +39,7 @@ Partial Public Class FrmMain
 				i = 0
 			
 			' Parameters 0 to 446 inclusive, 447 lines in all, are converted.
-			Do While i <= 446
+			Do While i <= ALC700_PY1 - 1
 				
 				' Values from 32768 up go through Cint16 and print as negative numbers.
 				If IndataConfig(i) >= 32768 Then

@@ -246,7 +246,7 @@ Module Initial_Value
     ''' </summary>
     Public Sub Fun_Name_init()
         Dim i As Integer = 0
-        ReDim GetName(446)
+        ReDim GetName(ALC700_PY1 - 1)
         If InitValue(1) = 0 Then
             i = 0
             GetName(i + 0) = "模块地址"
@@ -675,7 +675,7 @@ Module Initial_Value
         ' them strictly in order, so the place of each assignment is its setting index. Inserting
         ' or deleting one line moves every later default onto the wrong setting. One extra line
         ' throws IndexOutOfRangeException at index 447.
-        ReDim InitConfig(446)
+        ReDim InitConfig(ALC700_PY1 - 1)
         InitConfig(i) = 1
         InitConfig(ADD_SELF(i)) = 124
         InitConfig(ADD_SELF(i)) = 103
@@ -1124,7 +1124,7 @@ Module Initial_Value
         InitConfig(ADD_SELF(i)) = 540
         InitConfig(ADD_SELF(i)) = 1
         ' Slots 399 to 446 are all zero. The last line of the table writes index 446, the highest
-        ' slot ReDim InitConfig(446) allows.
+        ' slot ReDim InitConfig(ALC700_PY1 - 1) allows.
         InitConfig(ADD_SELF(i)) = 0
         InitConfig(ADD_SELF(i)) = 0
         InitConfig(ADD_SELF(i)) = 0
