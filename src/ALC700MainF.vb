@@ -55,8 +55,8 @@ Module ALC700MainF
     ''' </summary>
     Public Function WriteConfig() As Boolean
         Dim i As Integer
-        Dim j As UShort = 0
-        Dim index As Boolean = False
+        Dim Register As UShort = 0
+        Dim SkipWord As Boolean = False
         Dim ret As Boolean = False
         Dim target As Integer
         If Com_Hold Then Exit Function
@@ -77,13 +77,13 @@ Module ALC700MainF
                     If i < target Then
                         ' Config word i lives at register 256 + i, so word 10 goes to register
                         ' 266.
-                        j = 256 + i
+                        Register = 256 + i
                     Else
-                        index = True
+                        SkipWord = True
                     End If
 
-                    If Not index Then
-                        If Not ReadWriteData(0, 6, j, IndataConfig(i), 0) Then
+                    If Not SkipWord Then
+                        If Not ReadWriteData(0, 6, Register, IndataConfig(i), 0) Then
                             If MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Critical + vbRetryCancel + MsgBoxStyle.Question) = MsgBoxResult.Retry Then
                                 ' Stepping i back makes the Next revisit the same word, so Retry
                                 ' resends it.
@@ -93,7 +93,7 @@ Module ALC700MainF
                             End If
                         End If
                     Else
-                        index = False
+                        SkipWord = False
                     End If
                 ElseIf CancelFlag = 0 Then
                     ret = False
@@ -166,7 +166,7 @@ WriteConfig1:
                     Exit Sub
                 End If
 
-                ContorlType = InData(0)
+                ControlType = InData(0)
                 If Not ReadWriteData(ModAddr, 3, 0, RealData_PY1, 0) Then
                     WorkNum = 0
                     Exit Sub
@@ -184,7 +184,7 @@ WriteConfig1:
                 End If
 
             Case 3
-                If ContorlType = 704 Or ContorlType = 708 Then
+                If ControlType = 704 Or ControlType = 708 Then
 
                     ' Reads 144 bits, returned packed into 9 words.
                     If Not ReadWriteData(ModAddr, 1, 0, 144, 0) Then
@@ -245,7 +245,7 @@ WriteConfig1:
                         FrmMain.Text = IIf(InitValue(1) = 0, "型号检测中", "Type is checking ") & "  V" & Application.ProductVersion
                     End If
                 End If
-                If ContorlType <> 704 And ContorlType <> 708 Then
+                If ControlType <> 704 And ControlType <> 708 Then
                     Exit Sub
                 End If
 
@@ -262,7 +262,7 @@ WriteConfig1:
                     ' RemoteControl is one-based, so 0 means no command. Function 5 takes 0 or
                     ' &HFF00 as its value. After the first command the flag stays 1, so later
                     ' commands send &HFF00.
-                    If RemoteContorlFlag = 0 Then
+                    If RemoteControlFlag = 0 Then
 
                         If Not ReadWriteData(ModAddr, 5, ComCmd.RemoteControl - 1, 0, 0) Then
                             WorkNum = 0
@@ -277,7 +277,7 @@ WriteConfig1:
                         Else
                         End If
                     End If
-                    RemoteContorlFlag = 1
+                    RemoteControlFlag = 1
                     ComCmd.RemoteControl = 0
                     ' Stay on 4 only when a config read is pending, so the next call enters case
                     ' 5.
@@ -297,11 +297,11 @@ WriteConfig1:
                         WorkNum = 0
                         Exit Sub
                     End If
-                    Display_Output_Costom = True
-                    ContorlType = InData(0)
+                    Display_Output_Custom = True
+                    ControlType = InData(0)
                     ' WriteConfig checks this string. Any type other than 708 is treated as
                     ' ALC704.
-                    If ContorlType = 708 Then
+                    If ControlType = 708 Then
                         InitValue(0) = "ALC708"
                     Else
                         InitValue(0) = "ALC704"
@@ -325,7 +325,7 @@ WriteConfig1:
                         MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                     End If
                     ComCmd.RConfig = False
-                    Display_Output_Costom = False
+                    Display_Output_Custom = False
                     If (WorkNum = 5) And Not ComCmd.WConfig Then
                         WorkNum = 2
 
@@ -497,8 +497,8 @@ WriteConfig1:
     Public Function ReadEventlog() As Boolean
         Dim EventType As Byte
         Dim EventName As String
-        Dim Temp0 As Short
-        Dim a, EventLogCount, AddrTmp As Byte
+        Dim RecordIndex As Short
+        Dim a, NewestRecord, RecordCount As Byte
 
         If RealTimeData(68) > 12 Then
             If Not ReadWriteData(ModAddr, 3, 734, 2, 0) Then
@@ -512,25 +512,25 @@ WriteConfig1:
         FrmMain.ToolStripProgressBar1.Value = 0
         FrmMain.ToolStripProgressBar1.Visible = True
         ' The low byte of the first word is the number of stored records.
-        AddrTmp = InData(0) Mod 256
-        EventLogCount = InData(1) \ 256
+        RecordCount = InData(0) Mod 256
+        NewestRecord = InData(1) \ 256
         ' No records gives a 1 x 1 empty table and returns True without refreshing the event form.
-        If AddrTmp = 0 Then
+        If RecordCount = 0 Then
             ReDim EventLog(0, 0)
             Return True
         End If
-        ReDim EventLog(AddrTmp - 1, 3)
+        ReDim EventLog(RecordCount - 1, 3)
         a = 0
-        ' Fewer than 99 records means the buffer has not wrapped, so records are read from AddrTmp
-        ' down to 1.
-        If AddrTmp < 99 Then
-            For Temp0 = AddrTmp To 1 Step -1
-                ' Function 12 reads the single record at index Temp0. Word 0 is the event code and
-                ' words 1 to 12 are ASCII characters of the date and time.
-                If Not ReadWriteData(ModAddr, 12, Temp0, 1, 0) Then
+        ' Fewer than 99 records means the buffer has not wrapped, so records are read from
+        ' RecordCount down to 1.
+        If RecordCount < 99 Then
+            For RecordIndex = RecordCount To 1 Step -1
+                ' Function 12 reads the single record at index RecordIndex. Word 0 is the event code
+                ' and words 1 to 12 are ASCII characters of the date and time.
+                If Not ReadWriteData(ModAddr, 12, RecordIndex, 1, 0) Then
                     Return False
                 End If
-                FrmMain.ToolStripProgressBar1.Value = ((AddrTmp - Temp0) * 100) \ AddrTmp
+                FrmMain.ToolStripProgressBar1.Value = ((RecordCount - RecordIndex) * 100) \ RecordCount
                 If InData(0) < 23 Then
                     EventType = 1
                 ElseIf InData(0) < 29 Then
@@ -557,12 +557,12 @@ WriteConfig1:
             Next
         Else
             ' A full buffer with a zero position is read straight from 99 down to 1.
-            If EventLogCount = 0 Then
-                For Temp0 = 99 To 1 Step -1
-                    If Not ReadWriteData(ModAddr, 12, Temp0, 1, 0) Then
+            If NewestRecord = 0 Then
+                For RecordIndex = 99 To 1 Step -1
+                    If Not ReadWriteData(ModAddr, 12, RecordIndex, 1, 0) Then
                         Return False
                     End If
-                    FrmMain.ToolStripProgressBar1.Value = ((AddrTmp - Temp0) * 100) \ AddrTmp
+                    FrmMain.ToolStripProgressBar1.Value = ((RecordCount - RecordIndex) * 100) \ RecordCount
                     If InData(0) < 23 Then
                         EventType = 1
                     ElseIf InData(0) < 29 Then
@@ -585,14 +585,14 @@ WriteConfig1:
                     a += 1
                 Next
             Else
-                ' Otherwise the ring is read from EventLogCount down to 1, then from 99 down to
-                ' EventLogCount + 1. With EventLogCount 40 that is 40 to 1, then 99 to 41, which
+                ' Otherwise the ring is read from NewestRecord down to 1, then from 99 down to
+                ' NewestRecord + 1. With NewestRecord 40 that is 40 to 1, then 99 to 41, which
                 ' is all 99 records.
-                For Temp0 = EventLogCount To 1 Step -1
-                    If Not ReadWriteData(ModAddr, 12, Temp0, 1, 0) Then
+                For RecordIndex = NewestRecord To 1 Step -1
+                    If Not ReadWriteData(ModAddr, 12, RecordIndex, 1, 0) Then
                         Return False
                     End If
-                    FrmMain.ToolStripProgressBar1.Value = ((AddrTmp - Temp0) * 100) \ AddrTmp
+                    FrmMain.ToolStripProgressBar1.Value = ((RecordCount - RecordIndex) * 100) \ RecordCount
                     If InData(0) < 23 Then
                         EventType = 1
                     ElseIf InData(0) < 29 Then
@@ -614,11 +614,11 @@ WriteConfig1:
                     EventLog(a, 3) = Chr(InData(7)) & Chr(InData(8)) & ":" & Chr(InData(9)) & Chr(InData(10)) & ":" & Chr(InData(11)) & Chr(InData(12))
                     a += 1
                 Next
-                For Temp0 = 99 To EventLogCount + 1 Step -1
-                    If Not ReadWriteData(ModAddr, 12, Temp0, 1, 0) Then
+                For RecordIndex = 99 To NewestRecord + 1 Step -1
+                    If Not ReadWriteData(ModAddr, 12, RecordIndex, 1, 0) Then
                         Return False
                     End If
-                    FrmMain.ToolStripProgressBar1.Value = ((AddrTmp - Temp0) * 100) \ AddrTmp
+                    FrmMain.ToolStripProgressBar1.Value = ((RecordCount - RecordIndex) * 100) \ RecordCount
                     If InData(0) < 23 Then
                         EventType = 1
                     ElseIf InData(0) < 29 Then

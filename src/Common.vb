@@ -79,7 +79,7 @@ err1:
         Dim I_Num As UInt16 = 0
         Dim Com_Num As UInt16 = 0
         Dim Init_Num As Byte = 3
-        Dim Num_Poistion As Byte = 3
+        Dim Num_Position As Byte = 3
         If Com_Hold = True Then Exit Function
         On Error GoTo Err1000
 Read_Continue:
@@ -106,27 +106,27 @@ Wr_Init:
             If FunNum = 3 Then
                 ByteNum = 2 * DataNum_I + 5
                 Com_Num = ByteNum - 5
-                Num_Poistion = 3
+                Num_Position = 3
             ElseIf FunNum = 5 Then
                 ByteNum = 8
                 Com_Num = ByteNum - 6
-                Num_Poistion = 4
+                Num_Position = 4
             ElseIf FunNum = 6 Then
                 ByteNum = 8
                 Com_Num = ByteNum - 6
-                Num_Poistion = 3
+                Num_Position = 3
             ElseIf FunNum = 1 Then
                 ByteNum = (DataNum_I \ 8 + 5) + IIf((DataNum_I Mod 8) <> 0, 1, 0)
                 Com_Num = ByteNum - 5
-                Num_Poistion = 3
+                Num_Position = 3
             ElseIf FunNum = 12 Then
                 ByteNum = (13 * DataNum_I) + 4
                 Com_Num = ByteNum - 4
-                Num_Poistion = 2
+                Num_Position = 2
             End If
         Else
             Com_Num = ByteNum - 5
-            Num_Poistion = 3
+            Num_Position = 3
         End If
         ReDim TmpBuf(7)
         TmpBuf(0) = Addr
@@ -196,17 +196,17 @@ Wr_Init:
             End If
             If FunNum = 1 Then
                 For i = 0 To Com_Num - 1 Step 2
-                    InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Poistion + 1)
-                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Poistion)
+                    InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Position + 1)
+                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Position)
                 Next i
             ElseIf FunNum = 12 Then
                 For i = 0 To Com_Num - 1
-                    InData(Err_Num + i + I_Num) = TmpBuf(i + Num_Poistion)
+                    InData(Err_Num + i + I_Num) = TmpBuf(i + Num_Position)
                 Next i
             Else
                 For i = 0 To Com_Num - 1 Step 2
-                    InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Poistion)
-                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Poistion + 1)
+                    InData(Err_Num + i \ 2 + I_Num) = TmpBuf(i + Num_Position)
+                    InData(Err_Num + i \ 2 + I_Num) = (InData(Err_Num + i \ 2 + I_Num) << 8) + TmpBuf(i + Num_Position + 1)
                 Next i
             End If
 
@@ -246,7 +246,7 @@ Err1000:
         Dim I_Num As UInt16 = 0
         Dim Com_Num As UInt16 = 0
         Dim Init_Num As Byte = 3
-        Dim Num_Poistion As Byte = 3
+        Dim Num_Position As Byte = 3
         On Error GoTo Err1000
 Write_Continue:
         Com_Hold = True
@@ -273,11 +273,11 @@ Wr_Init:
             If FunNum = 7 Then
                 ByteNum = 8
                 Com_Num = ByteNum - 6
-                Num_Poistion = 3
+                Num_Position = 3
             End If
         Else
             Com_Num = ByteNum - 5
-            Num_Poistion = 3
+            Num_Position = 3
         End If
         ReDim TmpBuf(7 + DataNum_I * 2)
         TmpBuf(0) = Addr

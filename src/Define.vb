@@ -113,7 +113,7 @@ Module Define
     Public LcdFontColor As New SolidBrush(Color.Black)
 
     Public Display_Str As Boolean
-    Public Display_Output_Costom As Boolean
+    Public Display_Output_Custom As Boolean
 
     Public ComCmd As Cmd
     Public JZSJData() As UInt16
@@ -131,7 +131,7 @@ Module Define
     Public KeyName As String
 
 
-    Public ContorlType As UInt16 '当前控制类型
+    Public ControlType As UInt16 '当前控制类型
 
     Public ActionType() As String
 
@@ -139,7 +139,7 @@ Module Define
     Public InputIndex As Byte
     Public Output_Frm_Num As Byte
     Public Input_Frm_Num As Byte
-    Public Realay_define_Num As Byte
+    Public Relay_define_Num As Byte
     Public Sensor_Frm_Num As Byte
     Public Bat_Frm_Num As Byte
     Public Sensor_Addr As UInteger
@@ -161,7 +161,7 @@ Module Define
         总数
     End Enum
 
-    Public RemoteContorlFlag As Byte = 1
+    Public RemoteControlFlag As Byte = 1
     Public CancelFlag As Byte = 1
 
 #Region "指令设置"

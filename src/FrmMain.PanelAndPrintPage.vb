@@ -7,62 +7,61 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
 #Region "Panel面板"
-    Dim tools_bool As Boolean
+    Dim PanelCollapsed As Boolean
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If tools_bool = False Then
+        If PanelCollapsed = False Then
             Me.Panel3.Visible = False
             Me.Splitter2.Visible = False
             ' Saved before shrinking so that expanding restores the width the user left.
-            Panel1_With = Me.Panel1.Width
+            Panel1_Width = Me.Panel1.Width
             Me.Panel1.Width = 22
             Me.Panel2.Visible = True
             Button2.Text = ">"
         Else
             Button2.Text = "<"
             Me.Panel2.Visible = False
-            Me.Panel1.Width = Me.Panel1_With
+            Me.Panel1.Width = Me.Panel1_Width
             Me.Panel3.Visible = True
             Me.Splitter2.Visible = True
         End If
-        ' True means the panel is collapsed.
-        tools_bool = Not tools_bool
+        PanelCollapsed = Not PanelCollapsed
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Me.Panel3.Visible Then
             Me.Panel3.Visible = False
             Me.Splitter2.Visible = False
-            Panel1_With = Me.Panel1.Width
+            Panel1_Width = Me.Panel1.Width
             Me.Panel1.Width = 22
             Me.Panel2.Visible = True
         Else
             Me.Panel2.Visible = True
-            Me.Panel1.Width = Me.Panel1_With
+            Me.Panel1.Width = Me.Panel1_Width
             Me.Panel3.Visible = True
             Me.Splitter2.Visible = True
         End If
     End Sub
     ''' <summary>
-    ''' While collapsed, hovering shows the panel without changing tools_bool. A click on the menu,
-    ''' toolbar or label then hides it again.
+    ''' While collapsed, hovering shows the panel without changing PanelCollapsed. A click on the
+    ''' menu, toolbar or label then hides it again.
     ''' </summary>
     Private Sub Button3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.MouseEnter
-        If tools_bool Then
-            Me.Panel1.Width = Me.Panel1_With
+        If PanelCollapsed Then
+            Me.Panel1.Width = Me.Panel1_Width
             Me.Panel2.Visible = True
             Me.Panel3.Visible = True
             Me.Splitter2.Visible = True
         End If
     End Sub
-    Dim Panel1_With As Integer
+    Dim Panel1_Width As Integer
     Private Sub Splitter2_SplitterMoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles Splitter2.SplitterMoved
-        Panel1_With = Me.Panel1.Width
+        Panel1_Width = Me.Panel1.Width
     End Sub
     Sub Label1_Click() Handles MenuStrip.Click, ToolStrip.Click, Label1.Click
-        If tools_bool = True And Me.Panel3.Visible = True Then
+        If PanelCollapsed = True And Me.Panel3.Visible = True Then
 
             Me.Panel3.Visible = False
             Me.Splitter2.Visible = False
-            Panel1_With = Me.Panel1.Width
+            Panel1_Width = Me.Panel1.Width
             Me.Panel1.Width = 22
             Me.Panel2.Visible = True
         End If
@@ -78,7 +77,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         Dim numberOfLines As Integer
-        Dim fontheight As UInt32 = 0
+        Dim linesPerPage As UInt32 = 0
         Dim leftMargin As Single = ev.MarginBounds.Left
         Dim topMargin As Single = ev.MarginBounds.Top
         Dim line As String = Nothing
@@ -90,14 +89,14 @@ Partial Public Class FrmMain
         End If
         ' Lines per page across both columns: twice the lines that fit in the margin height,
         ' rounded. With a margin height of 900 and a font height of 15, that is 2 * 60 = 120.
-        fontheight = 2 * CInt(ev.MarginBounds.Height / (printFont.GetHeight(ev.Graphics)))
+        linesPerPage = 2 * CInt(ev.MarginBounds.Height / (printFont.GetHeight(ev.Graphics)))
         '行数
         If InitValue(0) = "ALC708" Then
             ' -Int(-x) rounds up, so the page count is 1836 divided by lines per page, rounded up:
             ' 1836 / 120 = 15.3 gives 16. For any other module type PageSum stays 0.
-            PageSum = -Int(Val(-1836) / fontheight)
+            PageSum = -Int(Val(-1836) / linesPerPage)
         ElseIf InitValue(0) = "ALC704" Then
-            PageSum = -Int(Val(-1836) / fontheight)
+            PageSum = -Int(Val(-1836) / linesPerPage)
         End If
 
         PageNum = PageNum + 1
@@ -115,16 +114,16 @@ Partial Public Class FrmMain
         End If
         '绘制页面内容
 
-        While numberOfLines < fontheight
+        While numberOfLines < linesPerPage
             line = streamToPrint.ReadLine()
             If line Is Nothing Then Exit While
             ' The first half of a page's lines go in the left column. The rest start again at the
             ' top, half the margin width to the right.
-            If numberOfLines < (fontheight / 2) Then
+            If numberOfLines < (linesPerPage / 2) Then
                 YPos = topMargin + numberOfLines * printFont.GetHeight(ev.Graphics)
                 ev.Graphics.DrawString(line, printFont, System.Drawing.Brushes.Black, leftMargin, YPos, New StringFormat)
             Else
-                YPos = topMargin + (numberOfLines - (fontheight / 2)) * printFont.GetHeight(ev.Graphics)
+                YPos = topMargin + (numberOfLines - (linesPerPage / 2)) * printFont.GetHeight(ev.Graphics)
                 ev.Graphics.DrawString(line, printFont, System.Drawing.Brushes.Black, leftMargin + ev.MarginBounds.Width / 2, YPos, New StringFormat)
             End If
 

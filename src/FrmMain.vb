@@ -330,10 +330,10 @@ Partial Public Class FrmMain
 
         ' The captured part is the text between the ALC700 prefix and the closing .rar" of the
         ' link.
-        Dim patten1 As String = "soft/shuomingshu/ALC700(.*?).rar" & Chr(34)
+        Dim LinkPattern As String = "soft/shuomingshu/ALC700(.*?).rar" & Chr(34)
 
-        Dim patten2 As String = "soft/shuomingshu/ALC700"
-        Dim Regex As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(patten1, System.Text.RegularExpressions.RegexOptions.Multiline)
+        Dim LinkPrefix As String = "soft/shuomingshu/ALC700"
+        Dim Regex As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(LinkPattern, System.Text.RegularExpressions.RegexOptions.Multiline)
         Dim linebuf As String = ""
         Try
             'HTTP请求获取页面源代码
@@ -351,7 +351,7 @@ Partial Public Class FrmMain
                     linebuf = Regex.Match(linebuf).Value
                     If linebuf.Contains(".rar" & Chr(34)) = True Then
 
-                        linebuf = linebuf.Replace(patten2, "")
+                        linebuf = linebuf.Replace(LinkPrefix, "")
                         linebuf = linebuf.Replace(".rar" & Chr(34), "")
                         Exit While
                     End If

@@ -28,9 +28,9 @@ Public Class Frm_ALC700_Data
         Dim E_actionStr(5, 50) As String
         Dim I_counter As UInt16
         Dim tempstr(91) As String
-        ' Temparry holds per-category counts, indexed by ActionType, and each count also serves as
-        ' the next free column in E_actionStr.
-        Dim Temparry(5) As Byte
+        ' CategoryCount is indexed by ActionType, and each count also serves as the next free
+        ' column in E_actionStr.
+        Dim CategoryCount(5) As Byte
         '-----------------------------------------------   '
         If ComData_Err = True Or Com_Err = True Then
             ' On a communication or data error, all alarm lists and headers are hidden rather than
@@ -51,10 +51,10 @@ Public Class Frm_ALC700_Data
                 tempstr(xi) = GetActionName(xi)
                 ' if there have alarm, put it into corresponding array 
                 If BitDataN(BitData(xi \ 16), CUShort(xi Mod 16)) = True Then
-                    ' ActionType(xi) selects the category row, and Temparry holds the next free
+                    ' ActionType(xi) selects the category row, and CategoryCount holds the next free
                     ' slot in that row, so names keep ascending bit order within a category.
-                    E_actionStr(ActionType(xi), Temparry(ActionType(xi))) = tempstr(xi)
-                    Temparry(ActionType(xi)) += 1
+                    E_actionStr(ActionType(xi), CategoryCount(ActionType(xi))) = tempstr(xi)
+                    CategoryCount(ActionType(xi)) += 1
                 End If
             Next xi
 
@@ -68,7 +68,7 @@ Public Class Frm_ALC700_Data
                     '--------------------------------------------   '
                     ListBox1.Items.Clear()
                     Dim i As UInt16
-                    For i = 1 To Temparry(0)
+                    For i = 1 To CategoryCount(0)
                         ListBox1.Items.Add(E_actionStr(0, i - 1))
                     Next
                     Exit For
@@ -80,7 +80,7 @@ Public Class Frm_ALC700_Data
                     '--------------------------------------------   '
                     ListBox2.Items.Clear()
                     Dim i As UInt16
-                    For i = 1 To Temparry(1)
+                    For i = 1 To CategoryCount(1)
                         ListBox2.Items.Add(E_actionStr(1, i - 1))
                     Next
                     Exit For
@@ -91,7 +91,7 @@ Public Class Frm_ALC700_Data
                     '--------------------------------------------   '
                     ListBox3.Items.Clear()
                     Dim i As UInt16
-                    For i = 1 To Temparry(2)
+                    For i = 1 To CategoryCount(2)
                         ListBox3.Items.Add(E_actionStr(2, i - 1))
                     Next
                     Exit For
@@ -102,7 +102,7 @@ Public Class Frm_ALC700_Data
                     '--------------------------------------------   '
                     ListBox4.Items.Clear()
                     Dim i As UInt16
-                    For i = 1 To Temparry(3)
+                    For i = 1 To CategoryCount(3)
                         ListBox4.Items.Add(E_actionStr(3, i - 1))
                     Next
                     Exit For
@@ -113,7 +113,7 @@ Public Class Frm_ALC700_Data
                     '-------------------------------------------   '
                     ListBox5.Items.Clear()
                     Dim i As UInt16
-                    For i = 1 To Temparry(4)
+                    For i = 1 To CategoryCount(4)
                         ListBox5.Items.Add(E_actionStr(4, i - 1))
                     Next
                     Exit For
@@ -393,35 +393,35 @@ Public Class Frm_ALC700_Data
         Select Case name
             Case "Button17"
                 '停机
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 2
             Case "Button18"
                 'auto
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 5
             Case "Button19"
                 'manual
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 4
             Case "Button20"
                 '启动
 
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 1
             Case "Button21"
                 '报警复位
 
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 7
             Case "Button22"
                 '灯测试
 
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 8
             Case "Button23"
                 ' mute
 
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 9
             Case Else
         End Select

@@ -54,7 +54,7 @@ Friend Class Frm_Input
                 End If
                 If k Mod 5 = 1 Then combox.Items.AddRange((ParaSet.Input_C))
                 If k Mod 5 = 2 Then combox.Items.AddRange((ParaSet.InputAv_C))
-                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRanage_C))
+                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRange_C))
                 If k Mod 5 = 4 Then combox.Items.AddRange((ParaSet.Action_C))
             ElseIf Define.InitValue(1) = 1 Then
                 If k Mod 5 = 0 Then
@@ -63,7 +63,7 @@ Friend Class Frm_Input
                 End If
                 If k Mod 5 = 1 Then combox.Items.AddRange((ParaSet.Input_E))
                 If k Mod 5 = 2 Then combox.Items.AddRange((ParaSet.InputAv_E))
-                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRanage_E))
+                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRange_E))
                 If k Mod 5 = 4 Then combox.Items.AddRange((ParaSet.Action_E))
             End If
             k += 1

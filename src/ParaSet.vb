@@ -92,11 +92,11 @@ Module ParaSet
     Public InputAv_C() As String = New String() {"闭合有效", "断开有效"}
     Public InputAv_E() As String = New String() {"Close Activate", "Open Activate"}
 
-    Public InputRanage_C() As String = New String() {"无效", "一直有效", "起动开始有效", "安全延时后有效"}
+    Public InputRange_C() As String = New String() {"无效", "一直有效", "起动开始有效", "安全延时后有效"}
     ''' <summary>
     ''' Index 0 never active, 1 always, 2 from cranking, 3 after the safety delay.
     ''' </summary>
-    Public InputRanage_E() As String = New String() {"Never", "Always", "From Crank", "From Safety on"}
+    Public InputRange_E() As String = New String() {"Never", "Always", "From Crank", "From Safety on"}
 
     Public OutputAv_C() As String = New String() {"常开输出", "常闭输出"}
     Public OutputAv_E() As String = New String() {"Open", "Close"}
