@@ -144,53 +144,52 @@ Partial Public Class FrmMain
 
         ' Node tags are positional: each one goes to whatever node sits at that index, so any node
         ' added, removed or reordered in either language branch must be matched here. Top-level
-        ' children step by 4096 (1052672 - 1048576), third-level children by 256 (1052928 -
-        ' 1052672).
-        TreeView1.Nodes(0).Tag = 1048576
-        TreeView1.Nodes(0).Nodes(0).Tag = 1048576
-        TreeView1.Nodes(0).Nodes(1).Tag = 1052672
-        TreeView1.Nodes(0).Nodes(2).Tag = 1056768
-        TreeView1.Nodes(0).Nodes(3).Tag = 1060864
-        TreeView1.Nodes(0).Nodes(4).Tag = 1064960
-        TreeView1.Nodes(0).Nodes(5).Tag = 1069056
-        TreeView1.Nodes(0).Nodes(6).Tag = 1073152
+        ' children step by &H1000, third-level children by &H100.
+        TreeView1.Nodes(0).Tag = &H100000
+        TreeView1.Nodes(0).Nodes(0).Tag = &H100000
+        TreeView1.Nodes(0).Nodes(1).Tag = &H101000
+        TreeView1.Nodes(0).Nodes(2).Tag = &H102000
+        TreeView1.Nodes(0).Nodes(3).Tag = &H103000
+        TreeView1.Nodes(0).Nodes(4).Tag = &H104000
+        TreeView1.Nodes(0).Nodes(5).Tag = &H105000
+        TreeView1.Nodes(0).Nodes(6).Tag = &H106000
         ' ALC708 has two extra children (10 in all, 9 otherwise). The last child, the module
-        ' settings node, gets 1085440 in both layouts, and 1081344 is used only by ALC708.
+        ' settings node, gets &H109000 in both layouts, and &H108000 is used only by ALC708.
         If InitValue(0) = "ALC708" Then
-            TreeView1.Nodes(0).Nodes(7).Tag = 1077248
-            TreeView1.Nodes(0).Nodes(8).Tag = 1081344
-            TreeView1.Nodes(0).Nodes(9).Tag = 1085440
+            TreeView1.Nodes(0).Nodes(7).Tag = &H107000
+            TreeView1.Nodes(0).Nodes(8).Tag = &H108000
+            TreeView1.Nodes(0).Nodes(9).Tag = &H109000
         Else
-            TreeView1.Nodes(0).Nodes(7).Tag = 1077248
-            TreeView1.Nodes(0).Nodes(8).Tag = 1085440
+            TreeView1.Nodes(0).Nodes(7).Tag = &H107000
+            TreeView1.Nodes(0).Nodes(8).Tag = &H109000
         End If
 
 
-        TreeView1.Nodes(0).Nodes(1).Nodes(0).Tag = 1052672
-        TreeView1.Nodes(0).Nodes(1).Nodes(1).Tag = 1052928
-        TreeView1.Nodes(0).Nodes(1).Nodes(2).Tag = 1053184
+        TreeView1.Nodes(0).Nodes(1).Nodes(0).Tag = &H101000
+        TreeView1.Nodes(0).Nodes(1).Nodes(1).Tag = &H101100
+        TreeView1.Nodes(0).Nodes(1).Nodes(2).Tag = &H101200
 
-        TreeView1.Nodes(0).Nodes(2).Nodes(0).Tag = 1056768
-        TreeView1.Nodes(0).Nodes(2).Nodes(1).Tag = 1057024
-        TreeView1.Nodes(0).Nodes(2).Nodes(2).Tag = 1057280
+        TreeView1.Nodes(0).Nodes(2).Nodes(0).Tag = &H102000
+        TreeView1.Nodes(0).Nodes(2).Nodes(1).Tag = &H102100
+        TreeView1.Nodes(0).Nodes(2).Nodes(2).Tag = &H102200
 
-        TreeView1.Nodes(0).Nodes(4).Nodes(0).Tag = 1064960
-        TreeView1.Nodes(0).Nodes(4).Nodes(1).Tag = 1065216
-        TreeView1.Nodes(0).Nodes(4).Nodes(2).Tag = 1065472
-        TreeView1.Nodes(0).Nodes(4).Nodes(3).Tag = 1065728
+        TreeView1.Nodes(0).Nodes(4).Nodes(0).Tag = &H104000
+        TreeView1.Nodes(0).Nodes(4).Nodes(1).Tag = &H104100
+        TreeView1.Nodes(0).Nodes(4).Nodes(2).Tag = &H104200
+        TreeView1.Nodes(0).Nodes(4).Nodes(3).Tag = &H104300
 
-        TreeView1.Nodes(1).Tag = 1114112
-        TreeView1.Nodes(1).Nodes(0).Tag = 1114112
-        TreeView1.Nodes(1).Nodes(1).Tag = 1118208
-        TreeView1.Nodes(1).Nodes(2).Tag = 1122304
-        TreeView1.Nodes(1).Nodes(3).Tag = 1126400
+        TreeView1.Nodes(1).Tag = &H110000
+        TreeView1.Nodes(1).Nodes(0).Tag = &H110000
+        TreeView1.Nodes(1).Nodes(1).Tag = &H111000
+        TreeView1.Nodes(1).Nodes(2).Tag = &H112000
+        TreeView1.Nodes(1).Nodes(3).Tag = &H113000
 
-        TreeView1.Nodes(2).Tag = 1179648
-        TreeView1.Nodes(2).Nodes(0).Tag = 1179648
+        TreeView1.Nodes(2).Tag = &H120000
+        TreeView1.Nodes(2).Nodes(0).Tag = &H120000
 
         ' This must use the same condition as the one that adds the second calibration child, or
         ' Nodes(2).Nodes(1) will not exist.
-        If PNodeIndex = 2 And ChildIndex = 1 Then TreeView1.Nodes(2).Nodes(1).Tag = 1183744
+        If PNodeIndex = 2 And ChildIndex = 1 Then TreeView1.Nodes(2).Nodes(1).Tag = &H121000
 
         TreeView1.EndUpdate()
     End Sub
