@@ -997,13 +997,13 @@ Err1000:
 
     End Sub
 
-    Public Function Str_sd(ByVal Name_Costom As String, Optional ByVal Display_Bool As Boolean = True) As String
+    Public Function Str_sd(ByVal Name_Custom As String, Optional ByVal Display_Bool As Boolean = True) As String
         Dim i As Integer
         Dim Tmp_Sstr As String = ""
         Dim Err_str As String = ""
         Str_sd = ""
-        For i = 1 To Len(Name_Costom)
-            Tmp_Sstr = Mid(Name_Costom, i, 1)
+        For i = 1 To Len(Name_Custom)
+            Tmp_Sstr = Mid(Name_Custom, i, 1)
             If Tmp_Sstr = "" Then Continue For
 
             If Asc(Tmp_Sstr) < 0 Or Asc(Tmp_Sstr) > 128 Then
@@ -1022,15 +1022,15 @@ Err1000:
         End If
     End Function
 
-    Public Function Str_Tel(ByVal Name_Costom As String, Optional ByVal Display_Bool As Boolean = True) As String
+    Public Function Str_Tel(ByVal Name_Custom As String, Optional ByVal Display_Bool As Boolean = True) As String
         Dim Str As String
         Str = "0123456789+"
         Dim i As Integer
         Dim Tmp_Sstr As String = ""
         Dim Err_str As String = ""
         Str_Tel = ""
-        For i = 1 To Len(Name_Costom)
-            Tmp_Sstr = Mid(Name_Costom, i, 1)
+        For i = 1 To Len(Name_Custom)
+            Tmp_Sstr = Mid(Name_Custom, i, 1)
             If Tmp_Sstr = "" Then Continue For
             If InStr(Str, Tmp_Sstr, CompareMethod.Text) = 0 Then
                 Err_str = Err_str + Tmp_Sstr
@@ -1120,7 +1120,7 @@ Err1000:
     End Function
 
     Public Function Get_Sensor_Num(ByVal Addr As UInt32) As UInt16 'CS高报警开关 根据模块的地址
-        If ModConfig(Addr + 0) = 1 Then Return 7 Else Return 6
+        If ModConfig(Addr) = 1 Then Return 7 Else Return 6
     End Function
 
     Public Function Get_Input_String(ByVal Config_I0_Num As UInt16, ByVal Data_Num As UInt16, Optional ByVal Dis_str As Boolean = True) As String

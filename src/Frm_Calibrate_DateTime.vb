@@ -46,7 +46,7 @@ Public Class Frm_Calibrate_DateTime
 
         ' Energy is two 16-bit words, low plus high shifted 16, in tenths of kWh. Example: low
         ' 1234, high 1 gives 66770, shown as 6677.0.
-        Label6.Text = Format(CInt(JZSJData(29) + (CInt(JZSJData(30)) << 16)) / 10, "#0.0")
+        Label6.Text = Format((JZSJData(29) + (CInt(JZSJData(30)) << 16)) / 10, "#0.0")
 
         TimeSet_Command.Enabled = True
         PCTime_Command.Enabled = True

@@ -93,10 +93,10 @@ Public Class Frm_GSM
 
     Sub ReadValue()
         Try
-            Dim aryLbl As ComboBox() = _
-                         {[Comb_Week1], Comb_Week2, Comb_Week3, Comb_Week4, Comb_Week5, Comb_Week6, Comb_Week7, Comb_Week8, _
+            Dim aryWeek As ComboBox() = _
+                         {Comb_Week1, Comb_Week2, Comb_Week3, Comb_Week4, Comb_Week5, Comb_Week6, Comb_Week7, Comb_Week8, _
                          Comb_Week9, Comb_Week10, Comb_Week11, Comb_Week12, Comb_Week13, Comb_Week14, Comb_Week15, Comb_Week16}
-            Dim arydime As DateTimePicker() = _
+            Dim aryTime As DateTimePicker() = _
                          {DateTimePicker1, DateTimePicker2, DateTimePicker3, DateTimePicker4, DateTimePicker5, DateTimePicker6, DateTimePicker7, DateTimePicker8, _
                          DateTimePicker9, DateTimePicker10, DateTimePicker11, DateTimePicker12, DateTimePicker13, DateTimePicker14, DateTimePicker15, DateTimePicker16, _
                           DateTimePicker17, DateTimePicker18, DateTimePicker19, DateTimePicker20, DateTimePicker21, DateTimePicker22, DateTimePicker23, DateTimePicker24, _
@@ -159,9 +159,9 @@ Public Class Frm_GSM
             ' time, end time. For example, slot 15 uses 388, 389 and 390. Day indexes are not
             ' range-checked here, so an out-of-range value throws and ends the read at the Catch.
             For Read_C = 0 To 15
-                aryLbl(Read_C).SelectedIndex = IndataConfig(343 + 3 * Read_C)
-                arydime(Read_C * 2).Value = New Date(2013, 9, 8, IndataConfig(344 + 3 * Read_C) >> 8 And 255, IndataConfig(344 + 3 * Read_C) And 255, 0)
-                arydime(Read_C * 2 + 1).Value = New Date(2013, 9, 8, IndataConfig(345 + 3 * Read_C) >> 8 And 255, IndataConfig(345 + 3 * Read_C) And 255, 0)
+                aryWeek(Read_C).SelectedIndex = IndataConfig(343 + 3 * Read_C)
+                aryTime(Read_C * 2).Value = New Date(2013, 9, 8, IndataConfig(344 + 3 * Read_C) >> 8 And 255, IndataConfig(344 + 3 * Read_C) And 255, 0)
+                aryTime(Read_C * 2 + 1).Value = New Date(2013, 9, 8, IndataConfig(345 + 3 * Read_C) >> 8 And 255, IndataConfig(345 + 3 * Read_C) And 255, 0)
             Next
             ' Slots 1 to 7 are set to days 0 to 6 after reading, which replaces whatever the
             ' registers held for them.
@@ -214,10 +214,10 @@ Public Class Frm_GSM
     End Sub
 
     Sub WriteValue()
-        Dim aryLbl As ComboBox() = _
+        Dim aryWeek As ComboBox() = _
                      {Comb_Week1, Comb_Week2, Comb_Week3, Comb_Week4, Comb_Week5, Comb_Week6, Comb_Week7, Comb_Week8, _
                      Comb_Week9, Comb_Week10, Comb_Week11, Comb_Week12, Comb_Week13, Comb_Week14, Comb_Week15, Comb_Week16}
-        Dim arydime As DateTimePicker() = _
+        Dim aryTime As DateTimePicker() = _
                      {DateTimePicker1, DateTimePicker2, DateTimePicker3, DateTimePicker4, DateTimePicker5, DateTimePicker6, DateTimePicker7, DateTimePicker8, _
                      DateTimePicker9, DateTimePicker10, DateTimePicker11, DateTimePicker12, DateTimePicker13, DateTimePicker14, DateTimePicker15, DateTimePicker16, _
                       DateTimePicker17, DateTimePicker18, DateTimePicker19, DateTimePicker20, DateTimePicker21, DateTimePicker22, DateTimePicker23, DateTimePicker24, _
@@ -244,9 +244,9 @@ Public Class Frm_GSM
             ' previous values.
             If IndataConfig(200) = 3 Then
                 For Write_C = 0 To 15
-                    IndataConfig(343 + 3 * Write_C) = aryLbl(Write_C).SelectedIndex
-                    IndataConfig(344 + 3 * Write_C) = arydime(Write_C * 2).Value.Hour << 8 Or arydime(Write_C * 2).Value.Minute
-                    IndataConfig(345 + 3 * Write_C) = arydime(Write_C * 2 + 1).Value.Hour << 8 Or arydime(Write_C * 2 + 1).Value.Minute
+                    IndataConfig(343 + 3 * Write_C) = aryWeek(Write_C).SelectedIndex
+                    IndataConfig(344 + 3 * Write_C) = aryTime(Write_C * 2).Value.Hour << 8 Or aryTime(Write_C * 2).Value.Minute
+                    IndataConfig(345 + 3 * Write_C) = aryTime(Write_C * 2 + 1).Value.Hour << 8 Or aryTime(Write_C * 2 + 1).Value.Minute
                 Next
             End If
 

@@ -50,28 +50,28 @@ Friend Class Frm_Input
             If Define.InitValue(1) = 0 Then
                 If k Mod 5 = 0 Then
                     combox.MaxLength = 10
-                    combox.Items.AddRange((ParaSet.Input_define_C))
+                    combox.Items.AddRange(ParaSet.Input_define_C)
                 End If
-                If k Mod 5 = 1 Then combox.Items.AddRange((ParaSet.Input_C))
-                If k Mod 5 = 2 Then combox.Items.AddRange((ParaSet.InputAv_C))
-                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRange_C))
-                If k Mod 5 = 4 Then combox.Items.AddRange((ParaSet.Action_C))
+                If k Mod 5 = 1 Then combox.Items.AddRange(ParaSet.Input_C)
+                If k Mod 5 = 2 Then combox.Items.AddRange(ParaSet.InputAv_C)
+                If k Mod 5 = 3 Then combox.Items.AddRange(ParaSet.InputRange_C)
+                If k Mod 5 = 4 Then combox.Items.AddRange(ParaSet.Action_C)
             ElseIf Define.InitValue(1) = 1 Then
                 If k Mod 5 = 0 Then
                     combox.MaxLength = 20
-                    combox.Items.AddRange((ParaSet.Input_define_E))
+                    combox.Items.AddRange(ParaSet.Input_define_E)
                 End If
-                If k Mod 5 = 1 Then combox.Items.AddRange((ParaSet.Input_E))
-                If k Mod 5 = 2 Then combox.Items.AddRange((ParaSet.InputAv_E))
-                If k Mod 5 = 3 Then combox.Items.AddRange((ParaSet.InputRange_E))
-                If k Mod 5 = 4 Then combox.Items.AddRange((ParaSet.Action_E))
+                If k Mod 5 = 1 Then combox.Items.AddRange(ParaSet.Input_E)
+                If k Mod 5 = 2 Then combox.Items.AddRange(ParaSet.InputAv_E)
+                If k Mod 5 = 3 Then combox.Items.AddRange(ParaSet.InputRange_E)
+                If k Mod 5 = 4 Then combox.Items.AddRange(ParaSet.Action_E)
             End If
             k += 1
         Next
         For Each combox As ComboBox In Frm_NB
-            If Define.InitValue(1) = 0 Then combox.Items.AddRange((ParaSet.InputAv_C)) Else combox.Items.AddRange((ParaSet.InputAv_E))
+            If Define.InitValue(1) = 0 Then combox.Items.AddRange(ParaSet.InputAv_C) Else combox.Items.AddRange(ParaSet.InputAv_E)
         Next
-        If Define.InitValue(1) = 0 Then ComboBox24.Items.AddRange((ParaSet.LInput_Select_C)) Else ComboBox24.Items.AddRange((ParaSet.LInput_Select_E))
+        If Define.InitValue(1) = 0 Then ComboBox24.Items.AddRange(ParaSet.LInput_Select_C) Else ComboBox24.Items.AddRange(ParaSet.LInput_Select_E)
 
         ' Must be set before the ReadValue call below, since every packed word is read at
         ' Add_Start + channel.
@@ -169,7 +169,7 @@ Friend Class Frm_Input
                                    (((Frm_N(I1 + 4).SelectedIndex) And &HF) << 8)
                 Define.IndataConfig(&HA5 + k) = Frm_N(I1 + 1).SelectedIndex
                 ' Placeholder text in either language counts as no name, so it is stored as empty.
-                If Frm_N(I1).Text = ParaSet.info_Text_C(47) Or Frm_N(I1).Text = ParaSet.info_Text_E(47) Then Frm_N(I1).Text = ""
+                If Frm_N(I1).Text = ParaSet.info_Text_C(ParaSet.info_Text.输入显示内容) Or Frm_N(I1).Text = ParaSet.info_Text_E(ParaSet.info_Text.输入显示内容) Then Frm_N(I1).Text = ""
                 Common.Set_Str_Name(303 + k * 10, Frm_N(I1).Text, 2)
                 k += 1
             Next
@@ -196,7 +196,7 @@ Friend Class Frm_Input
     End Sub
     Private Sub WriteValue(ByRef ComBox As ComboBox, ByVal inputindex As Integer)
         Dim Str1 As String
-        If (ComBox.Text <> ParaSet.info_Text_C(47)) And (ComBox.Text <> ParaSet.info_Text_E(47)) Then
+        If (ComBox.Text <> ParaSet.info_Text_C(ParaSet.info_Text.输入显示内容)) And (ComBox.Text <> ParaSet.info_Text_E(ParaSet.info_Text.输入显示内容)) Then
             Str1 = Trim(ComBox.Text)
             ComBox.Text = Str1
         Else
@@ -224,16 +224,16 @@ Friend Class Frm_Input
     End Sub
 
     Private Sub ComboBoxNum_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged, ComboBox32.SelectedIndexChanged, ComboBox7.SelectedIndexChanged, ComboBox12.SelectedIndexChanged
-        Dim trb As ComboBox = CType(sender, ComboBox)
-        Dim trbname As String = trb.Name
+        Dim ComBox As ComboBox = CType(sender, ComboBox)
+        Dim ComBoxName As String = ComBox.Name
 
         Dim selectAdd As Byte
-        If trbname = "ComboBox2" Then
+        If ComBoxName = "ComboBox2" Then
             selectAdd = 0
             ' The type is written to the table before JC_ITEM checks it. A rejected choice is put
             ' back through SelectedIndex, which raises this event again and rewrites the old
             ' value.
-            Define.IndataConfig(&HA5 + selectAdd) = trb.SelectedIndex  '写参数
+            Define.IndataConfig(&HA5 + selectAdd) = ComBox.SelectedIndex  '写参数
             ' Only type index 1 shows the name, range, action and filter-time controls; the filter
             ' list stays visible for every type.
             If ComboBox2.SelectedIndex <> 1 Then ' 输入类型，非模拟量
@@ -253,9 +253,9 @@ Friend Class Frm_Input
                 ComboBox5.Visible = True
                 Label18.Visible = True
             End If
-        ElseIf trbname = "ComboBox32" Then
+        ElseIf ComBoxName = "ComboBox32" Then
             selectAdd = 1
-            Define.IndataConfig(&HA5 + selectAdd) = trb.SelectedIndex  '写参数
+            Define.IndataConfig(&HA5 + selectAdd) = ComBox.SelectedIndex  '写参数
             If ComboBox32.SelectedIndex <> 1 Then ' 输入类型，非模拟量
                 Label25.Visible = False
                 Label27.Visible = False
@@ -273,9 +273,9 @@ Friend Class Frm_Input
                 ComboBox35.Visible = True
                 Label26.Visible = True
             End If
-        ElseIf trbname = "ComboBox7" Then
+        ElseIf ComBoxName = "ComboBox7" Then
             selectAdd = 2
-            Define.IndataConfig(&HA5 + selectAdd) = trb.SelectedIndex  '写参数
+            Define.IndataConfig(&HA5 + selectAdd) = ComBox.SelectedIndex  '写参数
             If ComboBox7.SelectedIndex <> 1 Then ' 输入类型，非模拟量
                 Label2.Visible = False
                 Label3.Visible = False
@@ -293,9 +293,9 @@ Friend Class Frm_Input
                 ComboBox10.Visible = True
                 Label20.Visible = True
             End If
-        ElseIf trbname = "ComboBox12" Then
+        ElseIf ComBoxName = "ComboBox12" Then
             selectAdd = 3
-            Define.IndataConfig(&HA5 + selectAdd) = trb.SelectedIndex  '写参数
+            Define.IndataConfig(&HA5 + selectAdd) = ComBox.SelectedIndex  '写参数
             If ComboBox12.SelectedIndex <> 1 Then ' 输入类型，非模拟量
                 Label4.Visible = False
                 Label5.Visible = False
@@ -317,9 +317,9 @@ Friend Class Frm_Input
 
         ' Slot Define.Input_Frm_Num - 1 + selectAdd must stay within 0-49, the bounds of
         ' selectindex.
-        JC_ITEM(trb, Define.Input_Frm_Num - 1 + selectAdd)  '验证输入的合法性，不能出现重复使用的情况
+        JC_ITEM(ComBox, Define.Input_Frm_Num - 1 + selectAdd)  '验证输入的合法性，不能出现重复使用的情况
         selectindex(Define.Input_Frm_Num - 1 + selectAdd) = Define.IndataConfig(Add_Start + Define.Input_Frm_Num - 1 + selectAdd)
-        trb.Tag = trb.SelectedIndex
+        ComBox.Tag = ComBox.SelectedIndex
     End Sub
     ''' <summary>
     ''' 验证输入的合法性，不能出现重复使用的情况
@@ -329,16 +329,14 @@ Friend Class Frm_Input
         ' another type list on this form. Indices 0 and 1 may repeat. On rejection the previous
         ' index kept in Tag comes back.
         Dim k As Byte = 0
-        Dim Num_ycfw As Byte
         Dim frm_all As ComboBox() = New ComboBox() {ComboBox2, ComboBox32, ComboBox7, ComboBox12}
-        For Each SELECT0 As UInteger In selectindex
-            If (ComBox1.SelectedIndex = SELECT0) And (Num_copy <> k) Then
+        For Each SlotValue As UInteger In selectindex
+            If (ComBox1.SelectedIndex = SlotValue) And (Num_copy <> k) Then
                 If (ComBox1.SelectedIndex > 1) Then
                     ' Only slots 0-17 name a port in the warning; a clash in a later slot is
                     ' reverted without a message.
                     If k < 18 Then
-                        Num_ycfw = k + 1
-                        MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & Num_ycfw, MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
+                        MsgBox(Common.Info(ParaSet.info_Text.同样的设置已经存在输入口) + " " & (k + 1), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.警告))
                     End If
                     ' Tag starts as the designer string "0", so the first rejection returns to
                     ' index 0.
@@ -372,7 +370,7 @@ Friend Class Frm_Input
     Private Sub ComboBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.Click, ComboBox6.Click, ComboBox11.Click, ComboBox31.Click
         Dim ComBox As ComboBox
         ComBox = CType(sender, ComboBox)
-        If (ComBox.Text = ParaSet.info_Text_C(47)) Or (ComBox.Text = ParaSet.info_Text_E(47)) Then
+        If (ComBox.Text = ParaSet.info_Text_C(ParaSet.info_Text.输入显示内容)) Or (ComBox.Text = ParaSet.info_Text_E(ParaSet.info_Text.输入显示内容)) Then
             ComBox.Text = ""
             ComBox.ForeColor = System.Drawing.Color.Black
         End If
