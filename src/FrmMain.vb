@@ -448,14 +448,25 @@ Partial Public Class FrmMain
     ''' own, finalized after them at exit, ends the process with an unhandled exception.
     ''' </summary>
     Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' TmrMain is off while a poll step runs, and the step's DoEvents can run this close. The
+        ' step would go on with a disposed form, so the tick closes the form after the step.
+        If Not TmrMain.Enabled Then
+            ClosePending = True
+            e.Cancel = True
+            Return
+        End If
         InPW.Dispose()
         OperateSet.Dispose()
     End Sub
+
+    ''' <summary>Set by a close during a poll step; the tick closes the form after the step.</summary>
+    Dim ClosePending As Boolean
 
     Private Sub TmrMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrMain.Tick
         TmrMain.Enabled = False
         ALC700_Main()
         TmrMain.Enabled = True
+        If ClosePending Then Close()
     End Sub
 
     ''' <summary>
