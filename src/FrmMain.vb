@@ -281,7 +281,8 @@ Partial Public Class FrmMain
                         "and please inform vendors to add!")
                     End If
 
-                ElseIf New Version(VerCur) < New Version(VerNum) Then
+                ' Version takes two to four parts, so a one-part version such as V2 is read as 2.0.
+                ElseIf New Version(VerCur) < New Version(IIf(VerNum.Contains("."), VerNum, VerNum & ".0")) Then
                     If InitValue(1) = 0 Then
                         Result = MsgBox("当前版本:V" + VerCur + Chr(13) + Chr(10) + _
                         "最新版本:" + Vercon + Chr(13) + Chr(10) + _

@@ -30,31 +30,39 @@ Public Class LanguageTests
                         Assert.Equal("V9.9.9", Main.GetPage(Serve(url, "<p>下载中心</p>" & vbLf & "<a href=""soft/shuomingshu/ALC700V9.9.9.rar"">ALC700</a>")))
                         Assert.Equal("", Main.GetPage(Serve(url, "<p>暂无下载</p>")))
                         ' The menu asks the vendor host, here through a proxy on this machine. A two-digit minor
-                        ' version is newer, though its text sorts before the running one's.
+                        ' version is newer, though its text sorts before the running one's; a one-part version
+                        ' is newer by its major number.
                         Dim current As Version = Reflection.Assembly.GetEntryAssembly().GetName().Version
-                        Dim newer As String = "V" & current.Major & "." & (current.Minor + 10)
-                        Serve("http://*:18766/ziliao.html", "<a href=""soft/shuomingshu/ALC700" & newer & ".rar"">ALC700</a>")
                         Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
                         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", 18766)
-                        Answer = DialogResult.Cancel
-                        Main.在线更新ToolStripMenuItem.PerformClick()
+                        For Each newer As String In {"V" & current.Major & "." & (current.Minor + 10), "V" & (current.Major + 1)}
+                            Serve("http://*:18766/ziliao.html", "<a href=""soft/shuomingshu/ALC700" & newer & ".rar"">ALC700</a>")
+                            Messages.Clear()
+                            Answer = DialogResult.Cancel
+                            Main.在线更新ToolStripMenuItem.PerformClick()
+                            Assert.Contains(newer, Messages.Single())
+                        Next
                         Net.WebRequest.DefaultWebProxy = proxy
-                        Assert.Contains(newer, Messages.Single())
                     End Sub)
     End Sub
 
-    ''' <summary>Serves one GB2312 page at the url on this machine.</summary>
+    Private Shared Serving As Threading.Tasks.Task
+
+    ''' <summary>Serves one GB2312 page at the url on this machine, once the page before has closed its listener.</summary>
     Private Shared Function Serve(ByVal url As String, ByVal page As String) As String
+        If Serving IsNot Nothing Then Serving.Wait(5000)
         Dim listener As New Net.HttpListener()
         listener.Prefixes.Add(url.Substring(0, url.LastIndexOf("/"c) + 1))
         listener.Start()
         Dim body() As Byte = Text.Encoding.GetEncoding("GB2312").GetBytes(page)
-        Threading.Tasks.Task.Run(Sub()
-                                     Dim context As Net.HttpListenerContext = listener.GetContext()
-                                     context.Response.OutputStream.Write(body, 0, body.Length)
-                                     context.Response.Close()
-                                     listener.Close()
-                                 End Sub)
+        Serving = Threading.Tasks.Task.Run(Sub()
+                                               Dim context As Net.HttpListenerContext = listener.GetContext()
+                                               ' A set length, not chunks: closing the listener can cut off the last chunk.
+                                               context.Response.ContentLength64 = body.Length
+                                               context.Response.OutputStream.Write(body, 0, body.Length)
+                                               context.Response.Close()
+                                               listener.Close()
+                                           End Sub)
         Return url
     End Function
 
